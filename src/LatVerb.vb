@@ -1483,7 +1483,7 @@ Module LatVerb
             lat(0) = voc(2)
             If Left(voc(2), 1) = "*" Or Left(voc(2), 1) = "$" Then lat(0) = Mid(lat(0), 2)
         End If
-        If voc(0) = "faci" And pars(3) = 1 And pars(1) <= 2 And Not (pars(1) = 1 _
+        If voc(0) = "faci" And pars(3) = 1 And pars(1) <= 2 And pars(2) < 5 And Not (pars(1) = 1 _
         And pars(2) = 3) Then
             ' facio -> fio
             lat(0) = "fi"
@@ -1527,7 +1527,7 @@ Module LatVerb
                     lat(2) = "b"
                 Else
                     lat(2) = "e"
-                    If pars(0) = 0 Then lat(2) = "a"
+                    If pars(0) = 0 And (pars(3) = 0 Or Not impersonalpassive) Then lat(2) = "a"
                 End If
             End If
 
@@ -1715,7 +1715,7 @@ Module LatVerb
         latq = Trim(latq)
         If Right(latq, 4) = "\cf6" Then latq = Left(latq, Len(latq) - 4)
         If pars(2) = 2 And (testopt = 1 Or testopt = 4) _
-            And Not Right(latq, 1) = "!" Then latq = latq & "\cf0 !"
+            And InStr(latq, "!") = 0 Then latq = latq & "\cf0 !"
 
         ' Reflexive verbs:
 
@@ -1867,7 +1867,8 @@ Module LatVerb
 
                 If pars(1) = 1 Then
                     lat(0) = "ibi"
-                    If pars(0) = 0 Then lat(0) = "ib" : lat(6) = "o"
+                    If pars(0) = 0 Then lat(0) = "ib" : lat(6) = "o" : If pars(3) >= 1 Then lat(6) = "or"
+                    If pars(0) = 1 And pars(3) >= 1 Then lat(0) = "ibe"
                     If pars(0) = 7 Then lat(0) = "ibu"
                 End If
 
