@@ -495,7 +495,7 @@ Partial Friend Class TestAll
         If Not LatVerb.EndTest(2) Then SetQuestion()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
         ' seconds is incremented before the division, so it is never zero. Speed is correct
         ' answers per minute: 10 correct in 120 seconds gives 5.
         LatVerb.seconds += 1
@@ -519,22 +519,22 @@ Partial Friend Class TestAll
         End If
     End Sub
 
-    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         If LatVerb.QuitApp(1) Then
             End
         End If
     End Sub
 
-    Private Sub mnuSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSearch.Click
         ' F1 opens the help topic set on this form in Load.
         SendKeys.SendWait("{F1}")
     End Sub
 
-    Private Sub mnuMidi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuMidi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMidi.Click
         LatVerb.ToggleMidi()
     End Sub
 
-    Private Sub mnuWave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuWave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWave.Click
         LatVerb.ToggleWave()
     End Sub
 

@@ -295,24 +295,24 @@ Partial Friend Class TestMC
 
     End Sub
     '-----------------------------------------------------
-    Private Sub mnuExit_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+    Private Sub mnuExit_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles mnuExit.Click
         Dim temp As Boolean
         temp = QuitApp(1)
         If temp Then End
     End Sub
 
-    Private Sub mnuSearch_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+    Private Sub mnuSearch_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles mnuSearch.Click
 
         ' F1 opens the topic set up on HelpProvider1.
         System.Windows.Forms.SendKeys.SendWait("{F1}")
 
     End Sub
 
-    Private Sub mnuMidi_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+    Private Sub mnuMidi_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles mnuMidi.Click
         ToggleMidi()
     End Sub
 
-    Private Sub mnuWave_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+    Private Sub mnuWave_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles mnuWave.Click
         ToggleWave()
     End Sub
 

@@ -229,22 +229,22 @@ Friend Class TestPP
         If (midiexists And nomusic = False) Then Call SoundPlayer.CheckMidi(midiplayed, midistartpoint, midiendpoint)
     End Sub
 
-    Private Sub mnuExit_Click(sender As Object, e As EventArgs)
+    Private Sub mnuExit_Click(sender As Object, e As EventArgs) Handles mnuExit.Click
         If QuitApp(1) Then End
     End Sub
 
-    Private Sub mnuSearch_Click(sender As Object, e As EventArgs)
+    Private Sub mnuSearch_Click(sender As Object, e As EventArgs) Handles mnuSearch.Click
 
         ' F1 opens the help topic set in Load.
         SendKeys.SendWait("{F1}")
 
     End Sub
 
-    Private Sub mnuMidi_Click(sender As Object, e As EventArgs)
+    Private Sub mnuMidi_Click(sender As Object, e As EventArgs) Handles mnuMidi.Click
         ToggleMidi()
     End Sub
 
-    Private Sub mnuWave_Click(sender As Object, e As EventArgs)
+    Private Sub mnuWave_Click(sender As Object, e As EventArgs) Handles mnuWave.Click
         ToggleWave()
     End Sub
 

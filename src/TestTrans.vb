@@ -264,17 +264,17 @@ Public Class TestTrans
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         If midiexists And Not nomusic Then CheckMidi(midiplayed, midistartpoint, midiendpoint)
     End Sub
-    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         If QuitApp(1) Then End
     End Sub
-    Private Sub mnuSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSearch.Click
         ' F1 makes HelpProvider1 open the help file at this form's keyword.
         SendKeys.SendWait("{F1}")
     End Sub
-    Private Sub mnuMidi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuMidi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMidi.Click
         ToggleMidi()
     End Sub
-    Private Sub mnuWave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuWave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWave.Click
         ToggleWave()
 	End Sub
 
