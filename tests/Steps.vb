@@ -1,0 +1,56 @@
+''' <summary>
+''' The steps a user takes, done through the program's own forms and handlers.
+''' </summary>
+Module Steps
+    ''' <summary>The folder the program runs from, as the program names it.</summary>
+    ReadOnly Property ProgramFolder As String
+        Get
+            Return LatinVerb.My.MyProject.Application.Info.DirectoryPath
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Starts the program afresh as its start does (the licence check, then the Setup panel) and
+    ''' waits until Setup is active. A status other than the demo's is set as a test's own choice.
+    ''' </summary>
+    Sub StartProgram(Optional ByVal status As Short = 0)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        LatVerb.loaded = False : LatVerb.fileP = "" : LatVerb.fileN = "" : LatVerb.midiplaying = False
+        CallPrivate(New LatinVerb.My.MyApplication(), "OnCreateMainForm")
+        If status <> 0 Then LatVerb.userstatus = status
+        App.SetUp.Show()
+        WaitFor(Function() Form.ActiveForm Is App.SetUp, "the Setup panel")
+        Pause(100)
+    End Sub
+
+    ''' <summary>Load Verb File, as the demo does it.</summary>
+    Sub LoadDemo()
+        App.SetUp.LoadFile.PerformClick()
+    End Sub
+
+    ''' <summary>A full-version load: the file's lines handed to ProcessVocab as LoadFile_Click does.</summary>
+    Sub LoadList(ByVal path As String)
+        LatVerb.fileP = path : LatVerb.fileN = IO.Path.GetFileName(path)
+        CallPrivate(App.SetUp, "ProcessVocab", New ArrayList(IO.File.ReadAllLines(path)))
+    End Sub
+
+    Function VocabFile(ByVal name As String) As String
+        Return IO.Path.Combine(ProgramFolder, "Vocabs", name)
+    End Function
+
+    ''' <summary>Types a name, picks the test type (_TestSel_N) and presses Start Test.</summary>
+    Function StartTest(ByVal testType As Integer, Optional ByVal name As String = "Tester") As Form
+        App.SetUp.UserName3.Text = name
+        CType(App.SetUp.Controls.Find("_TestSel_" & testType, True)(0), RadioButton).Checked = True
+        App.SetUp.StartTest.PerformClick()
+        Dim f As Form = {CType(App.TestMC, Form), App.Test, App.TestAll, App.TestPP, App.TestTrans}(testType)
+        WaitFor(Function() Form.ActiveForm Is f AndAlso Not f.Controls.Find("CoverFrame", True)(0).Visible, f.Name)
+        Return f
+    End Function
+
+    Function Find(ByVal parent As Control, ByVal name As String) As Control
+        Return parent.Controls.Find(name, True)(0)
+    End Function
+End Module
