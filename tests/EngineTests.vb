@@ -46,4 +46,17 @@ Public Class EngineTests
                    Next
                End Sub)
     End Sub
+    ' The endings, pronouns and auxiliaries come from the resource strings that loading a list
+    ' reads (str101-str113).
+    <Fact>
+    Sub TheDemoListsFormsTakeTheirEndingsAndEnglishFromTheResources()
+        UI.Run(Sub()
+                   StartProgram()
+                   LoadDemo()
+                   Assert.Equal("amaverunt / they loved", Form(1, 7, 3, 0, 0))
+                   Assert.Equal("amamini / you (p) are loved", Form(1, 6, 0, 1, 0))
+                   Assert.Equal("amaturus esse / to be about to love", Form(1, 8, 1, 0, 3))
+                   Assert.Equal("amavisses / you (s) might have loved", Form(1, 1, 5, 0, 1))
+               End Sub)
+    End Sub
 End Class

@@ -61,9 +61,8 @@ Module UI
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            Dim info() As Control = f.Controls.Find("UserMInfo", True)
-            If f.Visible AndAlso f.Modal AndAlso info.Length > 0 Then
-                Seen.Add(f.GetType().Name & ": " & info(0).Text)
+            If f.Visible AndAlso f.Modal Then
+                Seen.Add(f.GetType().Name & ": " & If(TypeOf f Is MessageForm, CType(f, MessageForm).UserMInfo.Text, ""))
                 If answers.Count = 0 Then
                     f.Close()
                 Else
