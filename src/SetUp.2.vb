@@ -21,7 +21,7 @@ Partial Friend Class SetUp
         ' the new list.
         Array.Clear(LatVerb.word, 0, LatVerb.word.Length) : Array.Clear(LatVerb.vocsize, 0, LatVerb.vocsize.Length)
         Array.Clear(LatVerb.contents, 0, LatVerb.contents.Length)
-        LatVerb.P = 0 : L = 0
+        LatVerb.P = 0 : L = 0 : voclo = 0 : vochi = 0
         ' With userstatus 0, loading is capped at 16 entries instead of 1000.
         If LatVerb.userstatus = 0 Then maxP = 16
         ContentList.Items.Clear()
@@ -86,7 +86,7 @@ Partial Friend Class SetUp
                             ' A bracket in field 3 must start at position 4 or later, follow a
                             ' space, enclose at least one character and end the field. Anything
                             ' else is error 5.
-                            If (K < 4 Or K > lastword Or lastword - K < 2 Or holder <> " " Or lastword <> Len(word(LatVerb.P, I))) Then FileError(word(LatVerb.P - 1, 0), L, 5)
+                            If (K < 4 Or K > lastword Or lastword - K < 2 Or holder <> " " Or lastword <> Len(word(LatVerb.P, I))) Then FileError(word(LatVerb.P - 1, 0), L, 5) : Exit Do
                         End If
                         ' Wraps the bracketed part in RTF colour codes. For example, "abc [de]"
                         ' (K=5, lastword=8) becomes "abc \cf13 [de]\cf0 ".
@@ -200,7 +200,7 @@ Partial Friend Class SetUp
 
             ' Drops the last four characters of the file name, so "verbs.txt" gives the header
             ' "VERBS".
-            LatVerb.loaded = True : LatVerb.highheader = UCase$(Strings.Left(LatVerb.fileN, Len(LatVerb.fileN) - 4))
+            LatVerb.loaded = Not LatVerb.usererr : LatVerb.highheader = UCase$(Strings.Left(LatVerb.fileN, Len(LatVerb.fileN) - 4))
             ' High score files are kept per verb list, under HiScores next to the program.
             LatVerb.highf1 = My.Application.Info.DirectoryPath + "\HiScores\H1_" + LatVerb.fileN
             LatVerb.highf2 = My.Application.Info.DirectoryPath + "\HiScores\H2_" + LatVerb.fileN
