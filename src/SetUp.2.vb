@@ -33,7 +33,7 @@ Partial Friend Class SetUp
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
             holder = "This is not a Latin Verb Master verb list file."
-            MessageEs.UserMInfo.Text = holder : MessageEs.ShowDialog(Me)
+            MessageEs.UserMInfo.Text = holder : MessageEs.ShowDialog(Me) : LatVerb.usererr = True
         Else
 
             ' Loading stops at the end of the list, at the first file error, or once maxP entries

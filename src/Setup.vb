@@ -66,7 +66,7 @@ Partial Friend Class SetUp
     Private Sub DemoOptionsSet()
         ' DemoOptionsSet does nothing until Load has finished setting the defaults.
         If IsInitialized = False Then Exit Sub
-        nosound = True
+        Dim wasmuted As Boolean = nosound : nosound = True
         ' Find(...)(0) throws if no control of that name exists, so every numbered control in
         ' these ranges must be on the form.
         For i As Short = 6 To 11 : Me.Controls.Find("_ConjSel_" & i, True)(0).Enabled = False : Next
@@ -80,7 +80,7 @@ Partial Friend Class SetUp
         ' them. moodopt 1 leaves only mood 0, because _MoodSel_2 was just cleared.
         tensopt = 13 : moodopt = 1 : numtensesel = 3
         For i As Short = 0 To 8 : Me.Controls.Find("_Preset_" & i, True)(0).Enabled = False : Next : presetopt = 0
-        Me.MascSel.CheckState = CheckState.Checked : mascopt = 1 : nosound = False
+        Me.MascSel.CheckState = CheckState.Checked : mascopt = 1 : nosound = wasmuted
     End Sub
     Private Sub InitializeSetUp()
         For i As Short = 0 To 5 : DirectCast(Me.Controls.Find("_ConjSel_" & i, True)(0), CheckBox).CheckState = CheckState.Checked : Next

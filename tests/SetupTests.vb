@@ -50,6 +50,8 @@ Public Class SetupTests
                        End If
                        Assert.Equal(If(i = 0, 1, 2), Seen.Count)
                        Assert.False(LatVerb.loaded, faults(i, 0))
+                       ' LoadFile_Click then shows no file as loaded.
+                       Assert.True(LatVerb.usererr, faults(i, 0))
                        Assert.Empty(App.SetUp.ContentList.Items)
                        Assert.Equal("", App.SetUp.VocabSel.Text)
                    Next
@@ -180,6 +182,8 @@ Public Class SetupTests
         UI.Run(Sub()
                    StartProgram()
                    App.SetUp._Preset_8.PerformClick()
+                   ' A user's choice of no sound stays too.
+                   App.SetUp.SoundOn.CheckState = CheckState.Unchecked
                    For Each t As Integer In {2, 1, 0}
                        CType(Find(App.SetUp, "_TestSel_" & t), RadioButton).Checked = True
                        Assert.Equal({63, 13, 1, 1}, Masks())
@@ -188,6 +192,7 @@ Public Class SetupTests
                        Assert.Equal(11, Unlocked())
                        Assert.False(App.SetUp._TestSel_3.Enabled)
                        Assert.False(App.SetUp._Preset_8.Enabled)
+                       Assert.True(LatVerb.nosound)
                    Next
                End Sub)
     End Sub
