@@ -498,7 +498,7 @@ Module LatVerb
         If N = 2 Then f = TestAll
         If N = 3 Then f = TestPP
         If N = 4 Then f = TestTrans
-        score = 0 : asked = 0 : toask = -1
+        score = 0 : asked = 0 : toask = -1 : totalscore = 0
         Array.Clear(prevq, 0, prevq.Length)
         prevqcount = 0 : qcode = ""
         qprcode = ""

@@ -386,8 +386,8 @@ Partial Friend Class TestAll
 
             LatVerb.asked += CShort(1)
             ' A 3rd singular pick with Perfect, Fut. Perf. or Pluperfect and a non-active voice
-            ' rewrites the question's person digit to 2, so that pick is accepted.
-            If Mid$(usercode, 1, 1) = "2" And Val(Mid$(usercode, 2, 1)) >= 3 And Val(Mid$(usercode, 4, 1)) >= 1 Then
+            ' rewrites a she or it question's person digit (3 or 4) to 2, so that pick is accepted.
+            If Mid$(usercode, 1, 1) = "2" And Val(Mid$(usercode, 2, 1)) >= 3 And Val(Mid$(usercode, 4, 1)) >= 1 And Val(Strings.Left(LatVerb.qcode, 1)) >= 3 And Val(Strings.Left(LatVerb.qcode, 1)) <= 4 Then
                 Mid$(LatVerb.qcode, 1, 1) = "2"
             End If
             ' For semi-deponent verbs, only the Semi-Dep. voice matches.
