@@ -133,6 +133,9 @@ Partial Friend Class SetUp
 			Exit Sub
 		End If
 		
+		' Each test starts on a new test form: under Mono a hidden form can stay marked as active
+		' after its messages, and showing it again then raises no Activated to set up the test.
+		My.Forms.TestMC = Nothing : My.Forms.Test = Nothing : My.Forms.TestAll = Nothing : My.Forms.TestPP = Nothing : My.Forms.TestTrans = Nothing
 		' The setup form hides itself before the chosen test form is shown.
 		Hide()
 		activateform = True

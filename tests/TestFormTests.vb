@@ -381,7 +381,8 @@ Public Class TestFormTests
 
     ''' <summary>
     ''' End (the Quit button): a question must be answered first in multiple choice and type in;
-    ''' then Continue goes on with the test and Setup returns to the Setup panel.
+    ''' then Continue goes on with the test, Setup returns to the Setup panel, and the next Start
+    ''' Test begins a new test.
     ''' </summary>
     <Fact>
     Sub EndWantsTheQuestionAnsweredThenContinueGoesOnAndSetupReturns()
@@ -413,6 +414,14 @@ Public Class TestFormTests
                    WaitFor(Function() Form.ActiveForm Is App.SetUp, "the Setup panel")
                    Assert.False(f.Visible)
                    Assert.Equal(2, Seen.Where(Function(s) s.StartsWith("MessageQc: ")).Count())
+
+                   ' Start Test again sets up a new test, also when the hidden form still counts as
+                   ' active, as Mono can leave it after its messages.
+                   GetType(Form).GetField("is_active", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, True)
+                   f = StartTest(0)
+                   Assert.Equal(0, CInt(LatVerb.asked))
+                   Assert.Equal("1", Find(f, "QNum2").Text)
+                   Assert.Equal("0", Find(f, "Score2").Text)
                End Sub)
     End Sub
 
