@@ -59,4 +59,20 @@ Public Class EngineTests
                    Assert.Equal("amavisses / you (s) might have loved", Form(1, 1, 5, 0, 1))
                End Sub)
     End Sub
+    ' Forms of the example list's other verbs that need their own rules: a compound of eo, an
+    ' impersonal passive, the gerundive of facio and the imperative of sum in a type-in test.
+    <Fact>
+    Sub TheExampleListsIrregularAndImpersonalVerbsTakeTheirOwnForms()
+        UI.Run(Sub()
+                   LoadExample()
+                   Dim w = Function(stem As String) CShort(Enumerable.Range(1, LatVerb.P).First(Function(i) LatVerb.word(i, 0) = stem))
+                   Assert.Equal("transibor / I will be crossed", Form(w("transeo"), 0, 1, 1, 0))
+                   Assert.Equal("transiberis / you (s) will be crossed", Form(w("transeo"), 1, 1, 1, 0))
+                   Assert.StartsWith("mihi ignoscetur / ", Form(w("ignosc~"), 0, 1, 1, 0))
+                   Assert.Equal("faciendus / fit to be made", Form(w("faci"), 8, 0, 1, 5))
+                   LatVerb.moodopt = 5 : LatVerb.tensopt = 1 : LatVerb.voicopt = 1
+                   LatVerb.StemEnd(5, 6, 0, False, 8, 0, 0, 2)
+                   Assert.Equal("es! (sum) / be! (s)", LatVerb.StripRTFcodes(LatVerb.quest(0)).Trim() & " / " & LatVerb.StripRTFcodes(LatVerb.answer(0)).Trim())
+               End Sub)
+    End Sub
 End Class
