@@ -28,6 +28,16 @@ Public Class TestFormTests
         Return a
     End Function
 
+    ''' <summary>The right answer as a wrong one shows it, with "~" as he/she/it.</summary>
+    Private Shared Function ShownAnswer() As String
+        Return LatVerb.StripRTFcodes(LatVerb.answer(0)).Replace("~he ", "he/she/it ").Replace("~she ", "he/she/it ").Replace("~it ", "he/she/it ")
+    End Function
+
+    ''' <summary>A principal parts question whose fourth part, in "-um", is left to fill in.</summary>
+    Private Shared Sub QuestionWithOpenUmFourthPart(ByVal f As Form)
+        QuestionWhere(f, Function() Not CType(Find(f, "_QuestionPP_3"), TextBox).ReadOnly AndAlso LatVerb.answer(3).EndsWith("um"))
+    End Sub
+
     ''' <summary>Asks new questions, as the program sets them, until one fits.</summary>
     Private Shared Sub QuestionWhere(ByVal f As Form, ByVal fits As Func(Of Boolean))
         Do
@@ -161,7 +171,7 @@ Public Class TestFormTests
 
                    Click(f, "OK")
                    Assert.Equal("2", Find(f, "QNum2").Text)
-                   Dim shown As String = LatVerb.StripRTFcodes(LatVerb.answer(0)).Replace("~he ", "he/she/it ").Replace("~she ", "he/she/it ").Replace("~it ", "he/she/it ")
+                   Dim shown As String = ShownAnswer()
                    Find(f, "AnswerBox").Text = "amo amas amat"
                    Click(f, "OK")
                    Assert.Equal("Wrong - the correct answer is :", Find(f, "Answer1").Text)
@@ -299,7 +309,7 @@ Public Class TestFormTests
                    Assert.Equal("1", Find(f, "Score2").Text)
 
                    Click(f, "OK")
-                   QuestionWhere(f, Function() Not CType(Find(f, "_QuestionPP_3"), TextBox).ReadOnly AndAlso LatVerb.answer(3).EndsWith("um"))
+                   QuestionWithOpenUmFourthPart(f)
                    Dim fourth As String = LatVerb.answer(3)
                    Dim us As String = Left(fourth, Len(fourth) - 2) & "us"
                    FillParts(f)
@@ -308,7 +318,7 @@ Public Class TestFormTests
                    Assert.Equal("Correct", Find(f, "Answer1").Text)
 
                    Click(f, "OK")
-                   QuestionWhere(f, Function() Not CType(Find(f, "_QuestionPP_3"), TextBox).ReadOnly AndAlso LatVerb.answer(3).EndsWith("um"))
+                   QuestionWithOpenUmFourthPart(f)
                    fourth = LatVerb.answer(3)
                    us = Left(fourth, Len(fourth) - 2) & "us"
                    FillParts(f)
@@ -321,7 +331,7 @@ Public Class TestFormTests
                    Assert.Equal(Color.Red.ToArgb(), Find(f, "_AnsPP_4").ForeColor.ToArgb())
 
                    Click(f, "OK")
-                   QuestionWhere(f, Function() Not CType(Find(f, "_QuestionPP_3"), TextBox).ReadOnly AndAlso LatVerb.answer(3).EndsWith("um"))
+                   QuestionWithOpenUmFourthPart(f)
                    FillParts(f)
                    Find(f, "_QuestionPP_3").Text = "x" & Left(LatVerb.answer(3), Len(LatVerb.answer(3)) - 2) & "us"
                    Click(f, "OK")
@@ -370,7 +380,7 @@ Public Class TestFormTests
                    Assert.Equal("", box.Text)
                    Click(f, "OK")
                    Assert.Equal(Pink, box.BackColor.ToArgb())
-                   Assert.Equal(LatVerb.StripRTFcodes(LatVerb.answer(0)).Replace("~he ", "he/she/it ").Replace("~she ", "he/she/it ").Replace("~it ", "he/she/it "),
+                   Assert.Equal(ShownAnswer(),
                                 Find(f, "Answer1b").Text)
                    Assert.Equal("2", Find(f, "Score2a").Text)
 
