@@ -122,9 +122,9 @@ Partial Friend Class SetUp
             ' The whole line runs only for userstatus > 0. Demo users get no dialog.
             If userstatus > 0 Then DialogueLoad.Title = "Please Select a File" : DialogueLoad.InitialDirectory = dirstr & "\Vocabs\" : DialogueLoad.Filter = "Text Files (*.txt)|*.txt" : fileP = "" : If DialogueLoad.ShowDialog() = System.Windows.Forms.DialogResult.OK Then fileP = DialogueLoad.FileName
             If fileP <> "" Then
-                ' fileN is the text after the last backslash. The list is cleared so lines from an
-                ' earlier file are not kept.
-                fileN = Mid(fileP, InStrRev(fileP, "\") + 1) : aL.Clear()
+                ' fileN is the file's own name, whichever separator the path holds. The list is
+                ' cleared so lines from an earlier file are not kept.
+                fileN = IO.Path.GetFileName(fileP) : aL.Clear()
                 Try
                     sr = New StreamReader(fileP)
                     While sr.Peek >= 0

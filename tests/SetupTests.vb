@@ -13,6 +13,24 @@ Public Class SetupTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A full-version list in another folder, opened through the file dialog (whose path has "/"
+    ''' under Mono), shows its own name, and View Scores starts its high score tables.
+    ''' </summary>
+    <Fact>
+    Sub AListOpenedThroughTheFileDialogKeepsItsNameForTheHighScores()
+        Dim tables() As String = {"H1_My Verbs.txt", "H2_My Verbs.txt"}.Select(Function(t) IO.Path.Combine(ProgramFolder, "HiScores", t)).ToArray()
+        UI.Run(Sub()
+                   Array.ForEach(tables, AddressOf IO.File.Delete)
+                   StartProgram(1)
+                   LoadList(ListFile("My Verbs", "* Latin Verb Master Data File"))
+                   Assert.Equal("My Verbs", App.SetUp.FileVLoaded2.Text)
+                   App.SetUp.ViewScores.PerformClick()
+                   Assert.True(App.HighScore.Visible)
+                   Assert.True(tables.All(AddressOf IO.File.Exists))
+               End Sub)
+    End Sub
+
     ''' <summary>A verb list in the temp folder: the header, a contents line, ten good items, then the given lines.</summary>
     Private Shared Function ListFile(ByVal name As String, ByVal header As String, ByVal ParamArray lines() As String) As String
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), name & ".txt")

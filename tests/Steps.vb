@@ -30,10 +30,10 @@ Module Steps
         App.SetUp.LoadFile.PerformClick()
     End Sub
 
-    ''' <summary>A full-version load: the file's lines handed to ProcessVocab as LoadFile_Click does.</summary>
+    ''' <summary>Load Verb File in the full version, its file dialog answered with the path.</summary>
     Sub LoadList(ByVal path As String)
-        LatVerb.fileP = path : LatVerb.fileN = IO.Path.GetFileName(path)
-        CallPrivate(App.SetUp, "ProcessVocab", New ArrayList(IO.File.ReadAllLines(path)))
+        FileToOpen = path
+        App.SetUp.LoadFile.PerformClick()
     End Sub
 
     Function VocabFile(ByVal name As String) As String

@@ -8,7 +8,9 @@ Module UI
     Private uiThread As Thread
     Private answerTimer As System.Windows.Forms.Timer
     Private ReadOnly answers As New Queue(Of String)
-    ''' <summary>Each dialog shown: its class name and then its text.</summary>
+    ''' <summary>The path that the next file dialog is answered with.</summary>
+    Public FileToOpen As String
+    ''' <summary>Each dialog of the program shown: its class name and then its text.</summary>
     Public ReadOnly Seen As New List(Of String)
 
     ''' <summary>The program's default form instances.</summary>
@@ -61,7 +63,11 @@ Module UI
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Visible AndAlso f.Modal Then
+            If f.Visible AndAlso f.Modal AndAlso f.GetType().Assembly Is GetType(Form).Assembly Then
+                ' Mono's file dialog: the path typed into its File name box, which has the focus, then Open.
+                f.ActiveControl.Text = FileToOpen
+                ButtonOf(f, "Open").PerformClick()
+            ElseIf f.Visible AndAlso f.Modal Then
                 Seen.Add(f.GetType().Name & ": " & If(TypeOf f Is MessageForm, CType(f, MessageForm).UserMInfo.Text, ""))
                 If answers.Count = 0 Then
                     f.Close()
