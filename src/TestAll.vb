@@ -322,7 +322,7 @@ Partial Friend Class TestAll
             _Voices_0.Enabled = True
             ' Moods 2 and above force Number and Person back to the first item. Moods 2 and 4 keep
             ' Number selectable. Moods 2 and 5 lock Tense to Present. Mood 5 disables Active and
-            ' forces Passive.
+            ' forces Passive. Moods 0 and 1 rebuild the person-and-number digit from the picks.
             If usermood >= 2 Then
                 Mid$(usercode, 1, 1) = Trim(Str(usernumb + 8))
                 For j = 0 To 1
@@ -332,7 +332,7 @@ Partial Friend Class TestAll
                 For j = 0 To 2
                     Me.Controls.Find("_Person_" & CStr(j), True)(0).Enabled = False
                 Next j
-                _Person_0.Checked = True
+                _Person_0.Checked = True : userpers = 0
                 If usermood = 2 Or usermood = 4 Then
                     For j = 0 To 1
                         Me.Controls.Find("_Number_" & CStr(j), True)(0).Enabled = True
@@ -348,6 +348,8 @@ Partial Friend Class TestAll
                     _Voices_0.Enabled = False
                     _Voices_1.Checked = True
                 End If
+            Else
+                Mid$(usercode, 1, 1) = Trim(Str(userpers - 5 * (usernumb = 1)))
             End If
             LatVerb.nosound = False
         End If

@@ -292,6 +292,26 @@ Public Class TestFormTests
     End Sub
 
     ''' <summary>
+    ''' Imperative forces 1st and Sing.; back on Indicative, a 1st singular question answered
+    ''' with them, after 3rd had been picked, is right.
+    ''' </summary>
+    <Fact>
+    Sub ParseTakesTheFirstSingularShownAfterImperativeAndBackToIndicative()
+        UI.Run(Sub()
+                   StartProgram(1)
+                   LoadList(VocabFile("Demo List 1.txt"))
+                   App.SetUp._MoodSel_2.CheckState = CheckState.Checked
+                   Dim f As Form = StartTest(2)
+                   QuestionWhere(f, Function() LatVerb.qcode = "0000")
+                   For Each button As String In {"_Person_2", "_Moods_2", "_Moods_0"}
+                       CType(Find(f, button), RadioButton).Checked = True
+                   Next
+                   Click(f, "OK")
+                   Assert.Equal("Correct", Find(f, "Answer1").Text)
+               End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Principal parts (full version): the parts filled in score; a fourth part in "-us" for
     ''' one in "-um" is right, and stays green when another part is wrong.
     ''' </summary>
