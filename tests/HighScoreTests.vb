@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class HighScoreTests
     Private Shared Function Table(ByVal n As Integer) As String
-        Return IO.Path.Combine(ProgramFolder, "HiScores", "H" & n & "_Demo List 1.txt")
+        Return ScoreTable(n, "Demo List 1")
     End Function
 
     ''' <summary>

@@ -19,7 +19,7 @@ Public Class SetupTests
     ''' </summary>
     <Fact>
     Sub AListOpenedThroughTheFileDialogKeepsItsNameForTheHighScores()
-        Dim tables() As String = {"H1_My Verbs.txt", "H2_My Verbs.txt"}.Select(Function(t) IO.Path.Combine(ProgramFolder, "HiScores", t)).ToArray()
+        Dim tables() As String = {ScoreTable(1, "My Verbs"), ScoreTable(2, "My Verbs")}
         UI.Run(Sub()
                    Array.ForEach(tables, AddressOf IO.File.Delete)
                    StartProgram(1)

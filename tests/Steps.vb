@@ -36,6 +36,11 @@ Module Steps
         App.SetUp.LoadFile.PerformClick()
     End Sub
 
+    ''' <summary>A high score table of a verb list: 1 the top 10, 2 the top 250.</summary>
+    Function ScoreTable(ByVal n As Integer, ByVal list As String) As String
+        Return IO.Path.Combine(ProgramFolder, "HiScores", "H" & n & "_" & list & ".txt")
+    End Function
+
     Function VocabFile(ByVal name As String) As String
         Return IO.Path.Combine(ProgramFolder, "Vocabs", name)
     End Function

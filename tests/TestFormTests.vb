@@ -13,12 +13,12 @@ Public Class TestFormTests
 
     ''' <summary>The high score tables of a verb list are deleted, so a test starts them afresh.</summary>
     Private Shared Sub DeleteTables(ByVal list As String)
-        IO.File.Delete(IO.Path.Combine(ProgramFolder, "HiScores", "H1_" & list & ".txt"))
-        IO.File.Delete(IO.Path.Combine(ProgramFolder, "HiScores", "H2_" & list & ".txt"))
+        IO.File.Delete(ScoreTable(1, list))
+        IO.File.Delete(ScoreTable(2, list))
     End Sub
 
     Private Shared Function TopTen(ByVal list As String) As String()
-        Return IO.File.ReadAllLines(IO.Path.Combine(ProgramFolder, "HiScores", "H1_" & list & ".txt"))
+        Return IO.File.ReadAllLines(ScoreTable(1, list))
     End Function
 
     ''' <summary>The right answer as a user gives it; the "~" before he, she or it is left out.</summary>

@@ -63,11 +63,12 @@ Module UI
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Visible AndAlso f.Modal AndAlso f.GetType().Assembly Is GetType(Form).Assembly Then
+            If Not (f.Visible AndAlso f.Modal) Then Continue For
+            If f.GetType().Assembly Is GetType(Form).Assembly Then
                 ' Mono's file dialog: the path typed into its File name box, which has the focus, then Open.
                 f.ActiveControl.Text = FileToOpen
                 ButtonOf(f, "Open").PerformClick()
-            ElseIf f.Visible AndAlso f.Modal Then
+            Else
                 Seen.Add(f.GetType().Name & ": " & If(TypeOf f Is MessageForm, CType(f, MessageForm).UserMInfo.Text, ""))
                 If answers.Count = 0 Then
                     f.Close()

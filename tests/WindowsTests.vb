@@ -113,11 +113,11 @@ Public Class WindowsTests
                    Assert.True(App.HighScore.Visible)
                    Assert.Equal("Hide Scores", App.SetUp.ViewScores.Text)
                    ' The table and the top 250 come from the list's own files in HiScores\.
-                   Dim top10() As String = IO.File.ReadAllLines(IO.Path.Combine(ProgramFolder, "HiScores", "H1_Demo List 1.txt"))
+                   Dim top10() As String = IO.File.ReadAllLines(ScoreTable(1, "Demo List 1"))
                    Assert.EndsWith("DEMO LIST 1", top10(0))
                    Assert.StartsWith(" 1  " & Find(App.HighScore, "_UserName_0").Text, top10(4))
                    Assert.StartsWith("10  " & Find(App.HighScore, "_UserName_9").Text, top10(13))
-                   Dim top250() As String = IO.File.ReadAllLines(IO.Path.Combine(ProgramFolder, "HiScores", "H2_Demo List 1.txt"))
+                   Dim top250() As String = IO.File.ReadAllLines(ScoreTable(2, "Demo List 1"))
                    Assert.Equal("Overall Top 250 Scores", App.HighScore.TopTotals.Lines(0))
                    Assert.Equal(Left(top250(4), 27), Left(App.HighScore.TopTotals.Lines(2), 27))
                    App.SetUp.ViewScores.PerformClick()
