@@ -634,7 +634,7 @@ Module LatVerb
         Do While max > 1
 
             max = max - 1
-            j = CShort(rand.Next(max - 1))
+            j = CShort(rand.Next(max + 1))
 
             temp = items(j)
             items(j) = items(max)
@@ -1207,12 +1207,12 @@ Module LatVerb
             Do
 
                 G = InStr(W, "(") : H = InStr(W, ")")
-                If G > 1 And H > 1 Then
+                If G > 0 And H > G Then
                     X = Mid(W, G, H - G + 1)
                     W = Replace(W, X, "")
                 End If
 
-            Loop Until G = 0 And H = 0
+            Loop Until G = 0 Or H <= G
             W = Trim(Replace(W, "  ", " "))
         Catch ex As Exception
 
@@ -2786,6 +2786,8 @@ Module LatVerb
         Next M
 
         Dim M0 As String, stream_writer As StreamWriter
+        ' A missing high score folder is made here: the loop below would retry its error for ever.
+        Directory.CreateDirectory(Left(highf1, InStrRev(highf1, "\")))
         Do
             On Error Resume Next
             DoEvents()

@@ -320,8 +320,9 @@ Partial Friend Class SetUp
             My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK05, AudioPlayMode.Background)
         End If
         Dim VSnrs, VSent As String
-        VSnrs = Trim(Strings.Left(ContentList.SelectedItem.ToString, 5))
-        If VSnrs = "0" Then Exit Sub
+        VSnrs = Trim(Strings.Left(CStr(ContentList.SelectedItem), 5))
+        ' No item, or the placeholder of a list without contents lines, gives no number.
+        If Val(VSnrs) = 0 Then Exit Sub
         VSent = Trim(VocabSel.Text)
         ' If the box still shows the default range from loading, the clicked number replaces it
         ' instead of being appended.

@@ -253,9 +253,9 @@ Partial Friend Class SetUp
                         Controls.Find("_ConjSel_" & S, True)(0).Enabled = False
                     Next S
                     For S = 5 To 11
-                        ' Preset 0 unchecks conjugations 5 to 11. Preset 8 only locks them and
-                        ' leaves their check state as it was.
-                        If LatVerb.presetopt = 0 Then CType(Controls.Find("_ConjSel_" & S, True)(0), CheckBox).CheckState = CheckState.Unchecked
+                        ' Both presets uncheck conjugations 5 to 11, so the boxes match the mask
+                        ' below. Preset 8 also locks them.
+                        CType(Controls.Find("_ConjSel_" & S, True)(0), CheckBox).CheckState = CheckState.Unchecked
                         If LatVerb.presetopt = 8 Then Controls.Find("_ConjSel_" & S, True)(0).Enabled = False
                     Next S
                     ' 1 + 2 + 4 + 8 + 16 = 31 is conjugations 0 to 4. This overwrites whatever the

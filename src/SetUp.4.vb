@@ -277,8 +277,8 @@ Partial Friend Class SetUp
 		Dim X As Short
 		Dim Y As Short
 		Dim Z As Short
-		Dim M As Short
-		Dim N As Short
+		Dim M As Double
+		Dim N As Double
 		For Y = 0 To 100
 			vocsize(Y, 1) = 0
 		Next Y
@@ -331,12 +331,12 @@ Partial Friend Class SetUp
 					Q = VB.Left(T, X - 1)
 					T = Mid(T, X + 1)
 				End If
-				M = CShort(VB.Val(Q))
+				M = VB.Val(Q)
 				N = M
 				Z = InStr(Q, "-")
 				If Z > 0 Then
-					M = CShort(VB.Val(VB.Left(Q, Z - 1)))
-					N = CShort(VB.Val(Mid(Q, Z + 1)))
+					M = VB.Val(VB.Left(Q, Z - 1))
+					N = VB.Val(Mid(Q, Z + 1))
 				End If
 				' Any bound outside voclo to vochi, or a reversed range such as "7-3", rejects the
 				' whole entry. An empty entry parses as list 0 and is caught here.

@@ -135,6 +135,7 @@ Partial Friend Class SetUp
                     End While
                     sr.Close()
                 Catch myerror As Exception
+                    If Not sr Is Nothing Then sr.Close()
                     strM = "A load error has occurred;" & ControlChars.Cr & "(" & Err.Number & " : " & ErrorToString(Err.Number) & ")" & ControlChars.Cr & ControlChars.Cr & "Please close this message box to continue."
                     MessageE.UserMInfo.Text = strM : MessageE.ShowDialog(Me)
                 End Try

@@ -679,6 +679,7 @@
         Me._AnsMC_2.Location = New System.Drawing.Point(8, 130)
         Me._AnsMC_2.Multiline = false
         Me._AnsMC_2.Name = "_AnsMC_2"
+        Me._AnsMC_2.ReadOnly = true
         Me._AnsMC_2.Size = New System.Drawing.Size(473, 38)
         Me._AnsMC_2.TabIndex = 38
         Me._AnsMC_2.TabStop = false

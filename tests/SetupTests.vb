@@ -31,15 +31,6 @@ Public Class SetupTests
                End Sub)
     End Sub
 
-    ''' <summary>A verb list in the temp folder: the header, a contents line, ten good items, then the given lines.</summary>
-    Private Shared Function ListFile(ByVal name As String, ByVal header As String, ByVal ParamArray lines() As String) As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), name & ".txt")
-        Dim good As New List(Of String) From {header, "#1 Test list"}
-        For i As Integer = 1 To 10 : good.Add("ama,,,love,,,1") : Next
-        IO.File.WriteAllLines(path, good.Concat(lines).ToArray())
-        Return path
-    End Function
-
     ''' <summary>
     ''' A full-version load of a faulty file shows the message of its fault (FileError's code, or
     ''' the header's) and loads nothing.
@@ -94,7 +85,7 @@ Public Class SetupTests
                    Assert.Equal("", EnterRange("1-2"))
                    Assert.Equal("1-2", App.SetUp.VocabSel.Text)
                    Assert.Equal(12, LatVerb.nw)
-                   For Each bad As String In {"2-1", "1,,2", "x", "1-4"}
+                   For Each bad As String In {"2-1", "1,,2", "x", "1-4", "40000"}
                        Assert.StartsWith("MessageE: The range of verb lists you have chosen does not make sense.", EnterRange(bad))
                        Assert.Equal(bad, App.SetUp.VocabSel.Text)
                    Next
@@ -192,6 +183,7 @@ Public Class SetupTests
                    App.SetUp._TestSel_3.Checked = True
                    Assert.Equal(0, Unlocked())
                    Assert.Equal(31, CInt(LatVerb.conjopt))
+                   AssertInStep()
                End Sub)
     End Sub
 

@@ -41,6 +41,15 @@ Module Steps
         Return IO.Path.Combine(ProgramFolder, "HiScores", "H" & n & "_" & list & ".txt")
     End Function
 
+    ''' <summary>A verb list in the temp folder: the header, a contents line, ten good items, then the given lines.</summary>
+    Function ListFile(ByVal name As String, ByVal header As String, ByVal ParamArray lines() As String) As String
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), name & ".txt")
+        Dim good As New List(Of String) From {header, "#1 Test list"}
+        For i As Integer = 1 To 10 : good.Add("ama,,,love,,,1") : Next
+        IO.File.WriteAllLines(path, good.Concat(lines).ToArray())
+        Return path
+    End Function
+
     Function VocabFile(ByVal name As String) As String
         Return IO.Path.Combine(ProgramFolder, "Vocabs", name)
     End Function

@@ -22,6 +22,13 @@ Public Class WindowsTests
                    Assert.Equal("1" & vbTab & "amo, amare, amavi, amatum, love", items(0))
                    Assert.Equal("1" & vbTab & "video, videre, vidi, visum, see", items(4))
                    Assert.Equal("3" & vbTab & "sum, esse, fui, (futurus), be", items(5))
+                   ' A meaning that starts with a bracketed hint is shown without it; a lone ")" stays.
+                   StartProgram(1)
+                   LoadList(ListFile("Hints", "* Latin Verb Master Data File", "voca,,,(to) call,,,1", "lauda,,,praise),,,1"))
+                   App.SetUp.ViewSelection.PerformClick()
+                   lines = App.ViewSelect.Controls.OfType(Of RichTextBox).Single().Lines
+                   Assert.Contains("1" & vbTab & "voco, vocare, vocavi, vocatum, call", lines)
+                   Assert.Contains("1" & vbTab & "laudo, laudare, laudavi, laudatum, praise)", lines)
                End Sub)
     End Sub
 
@@ -109,6 +116,8 @@ Public Class WindowsTests
                    Assert.Equal("MessageEs: You must load a verb list file before you can view high scores.", Seen.Single())
                    Assert.False(App.HighScore.Visible)
                    LoadDemo()
+                   ' A missing HiScores folder is made afresh.
+                   IO.Directory.Delete(IO.Path.Combine(ProgramFolder, "HiScores"), True)
                    App.SetUp.ViewScores.PerformClick()
                    Assert.True(App.HighScore.Visible)
                    Assert.Equal("Hide Scores", App.SetUp.ViewScores.Text)
