@@ -79,7 +79,7 @@ Module LatVerb
     '########################################################################################################'
     Sub ShowScore(ByVal N As Short, ByVal S As Short, ByVal A As Short, ByRef D As Form)
 
-        Dim M, scorepc As Short, scorestr, mess As String, scorecolor As Color
+        Dim scorepc As Short, scorestr As String, scorecolor As Color
         ' N : number of test
         ' S : score
         ' A : number of questions asked
@@ -143,7 +143,7 @@ Module LatVerb
     '########################################################################################################'
     Sub LoadedInfo(ByVal N As Short)
 
-        Dim M, k As Short, mess, abb As String, f As Form
+        Dim M As Short, mess, abb As String, f As Form
         ' N : TEST
         ' Fill in Info about loaded file:
 
@@ -272,7 +272,7 @@ Module LatVerb
 
         If userstatus = 2 Then
 
-            Dim PWfile, Whoisline1, Whoisline2 As String
+            Dim PWfile As String
 
             PWfile = My.Application.Info.DirectoryPath & "\Files\Password.txt"
 
@@ -493,7 +493,7 @@ Module LatVerb
         ' N : TEST
         ' A : NUMBER OF VERBS SELECTED
 
-        Dim pacewatch As Single, f As Form = Test
+        Dim f As Form = Test
         If N = 1 Then f = TestMC
         If N = 2 Then f = TestAll
         If N = 3 Then f = TestPP
@@ -683,7 +683,7 @@ Module LatVerb
     '                                       SUBROUTINE SetQuest( N )                                         '
     '########################################################################################################'
     Sub SetQuest(ByVal N As Short)
-        Dim RRchk, allused As Boolean, totreps, w, C, M, I As Short
+        Dim RRchk, allused As Boolean, w, C, M, I As Short
 
         ' PICKS A RANDOM WORD AND SETS UP THE QUESTION(S) FOR IT
 
@@ -787,7 +787,7 @@ Module LatVerb
     Function FindConjugation(ByVal W0 As String, ByVal W1 As String)
         ' Return Short code number from 0 - 12 of conjugation type based on the ending of W0$:
 
-        Dim FConj, EndL As Short, ML3, ML4 As String
+        Dim FConj As Short, ML3, ML4 As String
 
         ' Remove marker characters from the end of W0$:
         If Right(W0, 1) = "~" Or Right(W0, 1) = "#" Or _
@@ -1223,7 +1223,7 @@ Module LatVerb
     '                               SUBROUTINE EnglishVerb( C,RR )                                           '
     '########################################################################################################'
     Private Sub EnglishVerb(ByVal C As Short, ByVal RR As Boolean)
-        Dim pers As Short, ppp2 As String
+        Dim ppp2 As String
         Dim G, M As Short
 
         ' ARRAY eng(3) CONTAINS THE PARTS OF THE ENGLISH VERB.
@@ -1392,10 +1392,10 @@ Module LatVerb
     '                                   FUNCTION EngImperfect( E$ ) AS STRING                       '
     '########################################################################################################'
     Private Function EngImperfect(ByVal E As String)
-        Dim M, N, V, lenstring As Short
-        Dim V1, V2, lastchar, lastchar2 As String
+        Dim V As Short
+        Dim V1, lastchar, lastchar2 As String
         Dim secondlast, lastused, vowelcount As Short
-        vowelcount = 0 : N = 0 : lastused = 0
+        vowelcount = 0 : lastused = 0
         lastchar = Right(E, 1) : lastchar2 = Right(E, 2)
 
         'VERBS ENDING IN y, w, ee, en or er - final consonant not doubled
@@ -1465,7 +1465,7 @@ Module LatVerb
         ' Builds the Latin form in lat() from voc() and the parse codes in pars(),
         ' then joins the parts into latq.
 
-        Dim G, M, MN As Short
+        Dim M As Short
         ' initialize question strings for this question
         For M = 0 To 6 : lat(M) = "" : Next M
         latgenderalt = 0
@@ -1765,8 +1765,6 @@ Module LatVerb
     '                 9 (volo), 10 (nolo), 11 (malo) or 12 (edo)                                            '
     '########################################################################################################'
     Private Sub LatIrregVerb(ByVal C As Short, ByVal RR As Boolean)
-        Dim G, M, N, ML1, ML2, ML3, ML4 As String
-
         ' Personal endings for finite forms:
         If Not pars(2) > 1 Then
             If pars(3) = 0 Then lat(6) = latp(pars(0), 0)
@@ -2212,7 +2210,7 @@ Module LatVerb
     '########################################################################################################'
     Private Sub LatJoin(ByVal J1 As Short, ByVal J2 As Short)
         ' J1 = stem part, J2 = ending part; sets the linking vowel in lat(J1 + 1)
-        Dim M, N, ML1, ML2 As String
+        Dim M, N As String
         M = Right(lat(J1), 1)
         N = Left(lat(J2), 1)
 
@@ -2562,7 +2560,7 @@ Module LatVerb
     Private Sub VocabRead(ByVal C As Short, ByVal W As Short)
         ' Copies vocabulary entry W into voc() and sets the flags of the verb
 
-        Dim m0, m1 As String, G, M, MN As Short
+        Dim G, M, MN As Short
         For MN = 0 To 5 : voc(MN) = word(W, MN) : Next MN
 
         ' Anything after the first word of the meaning is kept in prep
@@ -2659,7 +2657,7 @@ Module LatVerb
     '########################################################################################################'
     Private Function RemoveSquareBrackets(ByRef item As String) As String
         ' REMOVE [abl. with, including, etc.] FROM ITEM$ AND RETURN THE RESULT TO ITEM$
-        Dim MR As Short, N As Short, M As Short, MS As Short
+        Dim MR As Short, MS As Short
         MR = InStr(item, "\cf13 [") : MS = InStr(item, "]\cf0")
         If MR = 0 Or MS = 0 Or MS < MR Then Return item
         item = Left(item, MR - 2) & Mid(item, MS + 5)
@@ -2682,9 +2680,8 @@ Module LatVerb
 
         If Not FileExist(highf1) Then ZeroTopTen()
 
-        Dim M, N As Short, X As String, L As Char
+        Dim M As Short, X As String
         Dim stream_reader As StreamReader
-        Dim stream_reader_ok As Boolean = False
 
         Do
             On Error Resume Next
@@ -2732,9 +2729,8 @@ Module LatVerb
 
         If Not FileExist(highf2) Then ZeroTop250()
 
-        Dim M, N As Short, X, Y As String
+        Dim M As Short, X, Y As String
         Dim stream_reader As StreamReader
-        Dim stream_reader_ok As Boolean = False
 
         Do
             On Error Resume Next
@@ -2862,9 +2858,9 @@ Module LatVerb
     '                              SUBROUTINE UpdateHighScores                                               '
     '########################################################################################################'
     Sub UpdateHighScores(ByVal N As Short)
-        Dim M, M0, N0, N1, N2, N3 As Short, pcode As String
-        Dim num1, msg, res1, date1, name1, totalstr, choicestr, resultstr, numberstr, timestr As String
-        Dim SCN, flag1, flag2, flag3 As Boolean
+        Dim M, M0, N0, N2, N3 As Short, pcode As String
+        Dim msg, totalstr, choicestr, resultstr, numberstr, timestr As String
+        Dim SCN, flag2, flag3 As Boolean
         Dim stream_writer As StreamWriter
         Dim f As Form = Test
         If N = 1 Then f = TestMC
@@ -3144,8 +3140,7 @@ Module LatVerb
         ' USERNAME
         Dim nm_text As String = New String(" "c, 25)   ' STRING TO RECEIVE USER NAME
         Dim nm_length As Integer = 25      ' SIZE OF STRING
-        Dim longvar As Integer
-        longvar = GetUserName(nm_text, nm_length)
+        GetUserName(nm_text, nm_length)
         nameofuser = Left(nm_text, InStr(nm_text, Chr(0)) - 1)
         If Trim(nameofuser) = "" Then nameofuser = "Anonymous"
         If usernameformat = "ULU" Then
@@ -3165,7 +3160,7 @@ Module LatVerb
         ' Selects a random midi file to play.
         ' Reads start and end points and passes those values and the name of the midi file
         ' to the playmidi function.
-        Dim R, Nfiles As Short, Mstring, fn, fn2, MS2 As String, MF2 As Short, sr As StreamReader
+        Dim R, Nfiles As Short, Mstring, fn, fn2, MS2 As String, sr As StreamReader
         Dim evrepeat As Boolean = False
         If nomusic Then Return
         SoundPlayer.StopMidi()
