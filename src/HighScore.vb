@@ -26,7 +26,7 @@ Public Class HighScore
                 ElseIf c = 0 Then
                     L.Text = CStr(M + 1)
                 Else
-                    L.Name = names(c) & CStr(M)
+                    L.Name = names(c) & M
                     If c = 1 Then L.ForeColor = Color.Blue
                 End If
                 If c >= 3 Then L.TextAlign = ContentAlignment.TopRight

@@ -714,7 +714,7 @@ Module LatVerb
 
             Loop Until (CLng(2 ^ C) And conjopt)
             If N = 3 Then
-                PrincipalParts(C, w, CShort(0))
+                PrincipalParts(C, w, 0)
                 quest0 = answer(0) : ans0 = Str(w)
             Else
                 If N = 4 Then
@@ -795,34 +795,34 @@ Module LatVerb
         ML3 = LCase(Right(W0, 1))
 
         FConj = 2
-        If ML3 = LCase("a") Then FConj = 0
-        If ML3 = LCase("e") Then FConj = 1
-        If ML3 = LCase("i") Then FConj = 3
+        If ML3 = "a" Then FConj = 0
+        If ML3 = "e" Then FConj = 1
+        If ML3 = "i" Then FConj = 3
 
         ML4 = LCase(Right(W0, 4))
-        If ML4 = LCase("capi") Or ML4 = LCase("cipi") Or _
-            ML4 = LCase("faci") Or ML4 = LCase("fici") Or ML4 = LCase("iaci") Or _
-            ML4 = LCase("fugi") Or ML4 = LCase("cupi") Or ML4 = LCase("rapi") Or _
-            ML4 = LCase("ripi") Or ML4 = LCase("mori") Or ML4 = LCase("pati") Then _
+        If ML4 = "capi" Or ML4 = "cipi" Or _
+            ML4 = "faci" Or ML4 = "fici" Or ML4 = "iaci" Or _
+            ML4 = "fugi" Or ML4 = "cupi" Or ML4 = "rapi" Or _
+            ML4 = "ripi" Or ML4 = "mori" Or ML4 = "pati" Then _
              FConj = 4
 
         ML3 = LCase(Right(W0, 5))
-        If ML3 = LCase("spici") Or ML3 = LCase("gredi") Or _
-           LCase(Right(W0, 3)) = LCase("ici") Then FConj = 4
+        If ML3 = "spici" Or ML3 = "gredi" Or _
+           LCase(Right(W0, 3)) = "ici" Then FConj = 4
 
-        If LCase(Right(W0, 3)) = LCase("sum") And LCase(Right(W1, 2)) = LCase("fu") _
+        If LCase(Right(W0, 3)) = "sum" And LCase(Right(W1, 2)) = "fu" _
                 Then FConj = 5
 
-        If LCase(Right(W0, 2)) = LCase("eo") Then FConj = 7
-        If LCase(Right(W0, 4)) = LCase("fero") Then FConj = 8
+        If LCase(Right(W0, 2)) = "eo" Then FConj = 7
+        If LCase(Right(W0, 4)) = "fero" Then FConj = 8
 
         ML4 = LCase(W0)
-        If ML4 = LCase("possum") Then FConj = 6
-        If ML4 = LCase("volo") Then FConj = 9
-        If ML4 = LCase("nolo") Then FConj = 10
-        If ML4 = LCase("malo") Then FConj = 11
+        If ML4 = "possum" Then FConj = 6
+        If ML4 = "volo" Then FConj = 9
+        If ML4 = "nolo" Then FConj = 10
+        If ML4 = "malo" Then FConj = 11
 
-        If ML4 = LCase("edo") Or ML4 = LCase("comedo") Then FConj = 12
+        If ML4 = "edo" Or ML4 = "comedo" Then FConj = 12
         FindConjugation = FConj
 
     End Function
@@ -1281,7 +1281,7 @@ Module LatVerb
             End If
             If pars(0) = 0 Then : eng(2) = "am"
             End If
-        ElseIf pars(3) = 1 And pars(2) = 0 And pars(1) = CShort(2) Then : eng(2) = "being"
+        ElseIf pars(3) = 1 And pars(2) = 0 And pars(1) = 2 Then : eng(2) = "being"
         End If
 
         eng(3) = voc(5)
@@ -1294,7 +1294,7 @@ Module LatVerb
         ElseIf pars(2) = 5 And (voc(1) = "" Or semidep Or nopassive > 0) Then
             eng(3) = voc(3)
 
-        ElseIf Not pars(3) = 1 And (pars(2) = 0 And pars(1) = CShort(2) Or pars(2) = 4 _
+        ElseIf Not pars(3) = 1 And (pars(2) = 0 And pars(1) = 2 Or pars(2) = 4 _
             And pars(1) = 0) Then
 
             eng(3) = voc(3)
@@ -2704,17 +2704,17 @@ Module LatVerb
 
         For M = 0 To 9
             X = stream_reader.ReadLine : top10(M, 0) = Trim(Mid(X, 5, 20))
-            HighScore.Controls("_UserName_" & CStr(M)).Text = top10(M, 0)
+            HighScore.Controls("_UserName_" & M).Text = top10(M, 0)
             top10(M, 1) = Trim(Mid(X, 27, 15))
-            HighScore.Controls("_UserScoreDate_" & CStr(M)).Text = _
+            HighScore.Controls("_UserScoreDate_" & M).Text = _
                     Mid(top10(M, 1), 8)
             top10(M, 2) = Trim(Mid(X, 43, 12))
-            HighScore.Controls("_UserScore_" & CStr(M)).Text = top10(M, 2)
+            HighScore.Controls("_UserScore_" & M).Text = top10(M, 2)
             top10(M, 3) = Trim(Mid(X, 58, 9))
-            HighScore.Controls("_UserResult_" & CStr(M)).Text = top10(M, 3)
+            HighScore.Controls("_UserResult_" & M).Text = top10(M, 3)
             top10(M, 4) = Trim(Mid(X, 70, 39))
             If (top10(M, 5) = "1") Then
-                HighScore.Controls("_UserName_" & CStr(M)).ForeColor = _
+                HighScore.Controls("_UserName_" & M).ForeColor = _
                     Color.Red
             End If
         Next M
@@ -2771,12 +2771,12 @@ Module LatVerb
         Dim M As Short
 
         For M = 0 To 9
-            HighScore.Controls("_UserName_" & CStr(M)).Text = "Latin Verb Master"
-            HighScore.Controls("_UserName_" & CStr(M)).ForeColor = Color.Blue
-            HighScore.Controls("_UserScoreDate_" & CStr(M)).Text = _
+            HighScore.Controls("_UserName_" & M).Text = "Latin Verb Master"
+            HighScore.Controls("_UserName_" & M).ForeColor = Color.Blue
+            HighScore.Controls("_UserScoreDate_" & M).Text = _
                 Format(Today, "dd-MM-yy")
-            HighScore.Controls("_UserScore_" & CStr(M)).Text = "0"
-            HighScore.Controls("_UserResult_" & CStr(M)).Text = "0/0"
+            HighScore.Controls("_UserScore_" & M).Text = "0"
+            HighScore.Controls("_UserResult_" & M).Text = "0/0"
             top10(M, 0) = "" : top10(M, 1) = "" : top10(M, 2) = "0"
             top10(M, 3) = "0/0" : top10(M, 4) = "" : top10(M, 5) = "0"
         Next M
@@ -2910,7 +2910,7 @@ Module LatVerb
         For M = 0 To 9
             If top10(M, 5) = "1" Then
                 top10(M, 5) = "0"
-                HighScore.Controls.Find("_UserName_" & CStr(M), True)(0).ForeColor = Color.Blue
+                HighScore.Controls.Find("_UserName_" & M, True)(0).ForeColor = Color.Blue
             End If
         Next M
         LoadScores()
@@ -3051,13 +3051,13 @@ Module LatVerb
                                     AudioPlayMode.WaitToComplete)
             End If
             For M = 0 To 2 Step 2
-                WellDone.Controls.Find("_Message_" & CStr(M), True)(0).Text = "Well done!" & _
+                WellDone.Controls.Find("_Message_" & M, True)(0).Text = "Well done!" & _
                     ChrW(13) & "You're in the top 10."
             Next M
             For M = 1 To 3 Step 2
-                WellDone.Controls.Find("_Message_" & CStr(M), True)(0).Text = _
+                WellDone.Controls.Find("_Message_" & M, True)(0).Text = _
                     "View high scores from the Setup panel."
-                WellDone.Controls.Find("_Message_" & CStr(M), True)(0).Visible = True
+                WellDone.Controls.Find("_Message_" & M, True)(0).Visible = True
             Next M
             WellDone.ShowDialog()
         ElseIf score = asked And score >= 10 Then
@@ -3068,12 +3068,12 @@ Module LatVerb
             End If
 
             For M = 0 To 2 Step 2
-                WellDone.Controls.Find("_Message_" & CStr(M), True)(0).Text = "Well done!" & _
+                WellDone.Controls.Find("_Message_" & M, True)(0).Text = "Well done!" & _
                     ChrW(13) & "You got everything right" & ChrW(13) & _
                     "(though you didn't make it into the top 10)."
             Next M
             For M = 1 To 3 Step 2
-                WellDone.Controls.Find("_Message_" & CStr(M), True)(0).Visible = False
+                WellDone.Controls.Find("_Message_" & M, True)(0).Visible = False
             Next M
             WellDone.ShowDialog()
         End If
@@ -3278,7 +3278,7 @@ Module LatVerb
             ChrW(13) & "please see the 'Windows programs' page at" & _
             ChrW(13) & "www.verbmaster.example."
         For n As Short = 0 To 8
-            Purchase.Controls("_PurchaseInfo_" & CStr(n)).Text = messages(n)
+            Purchase.Controls("_PurchaseInfo_" & n).Text = messages(n)
         Next
         Purchase.ShowDialog()
 

@@ -14,7 +14,7 @@ Public Class Purchase
         Dim h() As Integer = {100, 55, 18, 18, 18, 18, 18, 18, 18}
         For n As Integer = 0 To 8
             Dim L As New Label
-            L.Name = "_PurchaseInfo_" & CStr(n)
+            L.Name = "_PurchaseInfo_" & n
             L.SetBounds(20, y(n), 460, h(n))
             Controls.Add(L)
         Next

@@ -502,7 +502,7 @@ Partial Friend Class SetUp
 		Do 
 			X = InStr(T, "&#")
 			If X > 0 Then
-				Y = InStr(CInt(X), T, ";")
+				Y = InStr(X, T, ";")
 				If Y > X + 2 Then
 					Dim S As String
 					Dim Q As Short

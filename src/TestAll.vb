@@ -56,34 +56,34 @@ Partial Friend Class TestAll
             ' Imperfect.
             If (LatVerb.tensopt And 2 ^ k) Then
                 ' Find(...)(0) throws if no control has that name.
-                Me.Controls.Find("_Tenses_" & CStr(k), True)(0).Visible = True
+                Me.Controls.Find("_Tenses_" & k, True)(0).Visible = True
             Else
-                Me.Controls.Find("_Tenses_" & CStr(k), True)(0).Visible = False
+                Me.Controls.Find("_Tenses_" & k, True)(0).Visible = False
             End If
         Next k
         _Tenses_0.Checked = True
         For k = 0 To 5
             If (LatVerb.moodopt And 2 ^ k) Then
-                Me.Controls.Find("_Moods_" & CStr(k), True)(0).Visible = True
+                Me.Controls.Find("_Moods_" & k, True)(0).Visible = True
             Else
-                Me.Controls.Find("_Moods_" & CStr(k), True)(0).Visible = False
+                Me.Controls.Find("_Moods_" & k, True)(0).Visible = False
             End If
         Next k
         _Moods_0.Checked = True
         For k = 0 To 2
             If (LatVerb.voicopt And 2 ^ k) Then
-                Me.Controls.Find("_Voices_" & CStr(k), True)(0).Visible = True
+                Me.Controls.Find("_Voices_" & k, True)(0).Visible = True
             Else
-                Me.Controls.Find("_Voices_" & CStr(k), True)(0).Visible = False
+                Me.Controls.Find("_Voices_" & k, True)(0).Visible = False
             End If
         Next k
 
         ' _Voices_3 uses bit 4, the same bit as _Voices_2, so the two are shown or hidden
         ' together.
         If (LatVerb.voicopt And 4) Then
-            Me.Controls.Find("_Voices_" & CStr(3), True)(0).Visible = True
+            Me.Controls.Find("_Voices_3", True)(0).Visible = True
         Else
-            Me.Controls.Find("_Voices_" & CStr(3), True)(0).Visible = False
+            Me.Controls.Find("_Voices_3", True)(0).Visible = False
         End If
 
         _Voices_0.Checked = True
@@ -169,22 +169,22 @@ Partial Friend Class TestAll
         Question.Rtf = LatVerb.rtfheader & "\qc\b\f0\fs36\cf0 " & LatVerb.quest(0) & LatVerb.rtffooter
 
         For k = 0 To 1
-            Me.Controls.Find("_Number_" & CStr(k), True)(0).ForeColor = Color.White
-            CType(Me.Controls.Find("_Number_" & CStr(k), True)(0), RadioButton).Checked = False
+            Me.Controls.Find("_Number_" & k, True)(0).ForeColor = Color.White
+            CType(Me.Controls.Find("_Number_" & k, True)(0), RadioButton).Checked = False
         Next k
         For k = 0 To 2
-            Me.Controls.Find("_Person_" & CStr(k), True)(0).ForeColor = Color.White
-            CType(Me.Controls.Find("_Person_" & CStr(k), True)(0), RadioButton).Checked = False
+            Me.Controls.Find("_Person_" & k, True)(0).ForeColor = Color.White
+            CType(Me.Controls.Find("_Person_" & k, True)(0), RadioButton).Checked = False
         Next k
         For k = 0 To 3
-            Me.Controls.Find("_Voices_" & CStr(k), True)(0).ForeColor = Color.White
-            CType(Me.Controls.Find("_Voices_" & CStr(k), True)(0), RadioButton).Checked = False
+            Me.Controls.Find("_Voices_" & k, True)(0).ForeColor = Color.White
+            CType(Me.Controls.Find("_Voices_" & k, True)(0), RadioButton).Checked = False
         Next k
         For k = 0 To 5
-            Me.Controls.Find("_Tenses_" & CStr(k), True)(0).ForeColor = Color.White
-            CType(Me.Controls.Find("_Tenses_" & CStr(k), True)(0), RadioButton).Checked = False
-            Me.Controls.Find("_Moods_" & CStr(k), True)(0).ForeColor = Color.White
-            CType(Me.Controls.Find("_Moods_" & CStr(k), True)(0), RadioButton).Checked = False
+            Me.Controls.Find("_Tenses_" & k, True)(0).ForeColor = Color.White
+            CType(Me.Controls.Find("_Tenses_" & k, True)(0), RadioButton).Checked = False
+            Me.Controls.Find("_Moods_" & k, True)(0).ForeColor = Color.White
+            CType(Me.Controls.Find("_Moods_" & k, True)(0), RadioButton).Checked = False
         Next k
 
         _Number_0.Checked = True
@@ -311,13 +311,13 @@ Partial Friend Class TestAll
             LatVerb.nosound = True
             Dim j As Short
             For j = 0 To 1
-                Me.Controls.Find("_Number_" & CStr(j), True)(0).Enabled = True
+                Me.Controls.Find("_Number_" & j, True)(0).Enabled = True
             Next j
             For j = 0 To 2
-                Me.Controls.Find("_Person_" & CStr(j), True)(0).Enabled = True
+                Me.Controls.Find("_Person_" & j, True)(0).Enabled = True
             Next j
             For j = 0 To 5
-                Me.Controls.Find("_Tenses_" & CStr(j), True)(0).Enabled = True
+                Me.Controls.Find("_Tenses_" & j, True)(0).Enabled = True
             Next j
             _Voices_0.Enabled = True
             ' Moods 2 and above force Number and Person back to the first item. Moods 2 and 4 keep
@@ -326,21 +326,21 @@ Partial Friend Class TestAll
             If usermood >= 2 Then
                 Mid$(usercode, 1, 1) = Trim(Str(usernumb + 8))
                 For j = 0 To 1
-                    Me.Controls.Find("_Number_" & CStr(j), True)(0).Enabled = False
+                    Me.Controls.Find("_Number_" & j, True)(0).Enabled = False
                 Next j
                 _Number_0.Checked = True
                 For j = 0 To 2
-                    Me.Controls.Find("_Person_" & CStr(j), True)(0).Enabled = False
+                    Me.Controls.Find("_Person_" & j, True)(0).Enabled = False
                 Next j
                 _Person_0.Checked = True : userpers = 0
                 If usermood = 2 Or usermood = 4 Then
                     For j = 0 To 1
-                        Me.Controls.Find("_Number_" & CStr(j), True)(0).Enabled = True
+                        Me.Controls.Find("_Number_" & j, True)(0).Enabled = True
                     Next j
                 End If
                 If usermood = 2 Or usermood = 5 Then
                     For j = 0 To 5
-                        Me.Controls.Find("_Tenses_" & CStr(j), True)(0).Enabled = False
+                        Me.Controls.Find("_Tenses_" & j, True)(0).Enabled = False
                     Next j
                     _Tenses_0.Checked = True
                 End If
@@ -386,7 +386,7 @@ Partial Friend Class TestAll
         ' next question. SetQuestion restores "OK".
         If OK.Text = "OK" Then
 
-            LatVerb.asked += CShort(1)
+            LatVerb.asked += 1
             ' A 3rd singular pick with Perfect, Fut. Perf. or Pluperfect and a non-active voice
             ' rewrites a she or it question's person digit (3 or 4) to 2, so that pick is accepted.
             If Mid$(usercode, 1, 1) = "2" And Val(Mid$(usercode, 2, 1)) >= 3 And Val(Mid$(usercode, 4, 1)) >= 1 And Val(Strings.Left(LatVerb.qcode, 1)) >= 3 And Val(Strings.Left(LatVerb.qcode, 1)) <= 4 Then
@@ -403,7 +403,7 @@ Partial Friend Class TestAll
                 End If
                 Answer1.ForeColor = Color.Green
                 Answer1.Text = "Correct"
-                LatVerb.score += CShort(1)
+                LatVerb.score += 1
             Else
                 If Not LatVerb.nosound Then
                     My.Computer.Audio.Stop()
@@ -420,9 +420,9 @@ Partial Friend Class TestAll
                 If Val(Strings.Left(LatVerb.qcode, 1)) = 1 Or Val(Strings.Left(LatVerb.qcode, 1)) = 6 Then _Person_1.ForeColor = Color.FromArgb(0, 192, 0)
                 If Val(Strings.Left(LatVerb.qcode, 1)) >= 2 And Val(Strings.Left(LatVerb.qcode, 1)) <= 4 Or Val(Strings.Left(LatVerb.qcode, 1)) = 7 Then _Person_2.ForeColor = Color.FromArgb(0, 192, 0)
                 ' The tense, mood and voice digits index the button names directly.
-                Me.Controls.Find("_Tenses_" & CStr(Val(Mid(LatVerb.qcode, 2, 1))), True)(0).ForeColor = Color.FromArgb(0, 192, 0)
-                Me.Controls.Find("_Moods_" & CStr(Val(Mid(LatVerb.qcode, 3, 1))), True)(0).ForeColor = Color.FromArgb(0, 192, 0)
-                Me.Controls.Find("_Voices_" & CStr(Val(Mid(LatVerb.qcode, 4, 1))), True)(0).ForeColor = Color.FromArgb(0, 192, 0)
+                Me.Controls.Find("_Tenses_" & Val(Mid(LatVerb.qcode, 2, 1)), True)(0).ForeColor = Color.FromArgb(0, 192, 0)
+                Me.Controls.Find("_Moods_" & Val(Mid(LatVerb.qcode, 3, 1)), True)(0).ForeColor = Color.FromArgb(0, 192, 0)
+                Me.Controls.Find("_Voices_" & Val(Mid(LatVerb.qcode, 4, 1)), True)(0).ForeColor = Color.FromArgb(0, 192, 0)
             End If
 
             LatVerb.ShowScore(0, LatVerb.score, LatVerb.asked, Me)
@@ -432,7 +432,7 @@ Partial Friend Class TestAll
             AutoCheckOff(True)
             DisableClick = True
 
-            LatVerb.toask -= CShort(1)
+            LatVerb.toask -= 1
             ' The test ends after the last question has been checked.
             If LatVerb.toask = 0 Then LatVerb.TestOver(2, 0)
 
@@ -454,37 +454,37 @@ Partial Friend Class TestAll
         Dim j As Short
 
         For j = 0 To 1
-            CType(Me.Controls.Find("_Number_" & CStr(j), True)(0), RadioButton).AutoCheck = True
+            CType(Me.Controls.Find("_Number_" & j, True)(0), RadioButton).AutoCheck = True
         Next j
         For j = 0 To 2
-            CType(Me.Controls.Find("_Person_" & CStr(j), True)(0), RadioButton).AutoCheck = True
+            CType(Me.Controls.Find("_Person_" & j, True)(0), RadioButton).AutoCheck = True
         Next j
         For j = 0 To 5
-            CType(Me.Controls.Find("_Tenses_" & CStr(j), True)(0), RadioButton).AutoCheck = True
+            CType(Me.Controls.Find("_Tenses_" & j, True)(0), RadioButton).AutoCheck = True
         Next j
         For j = 0 To 3
-            CType(Me.Controls.Find("_Voices_" & CStr(j), True)(0), RadioButton).AutoCheck = True
+            CType(Me.Controls.Find("_Voices_" & j, True)(0), RadioButton).AutoCheck = True
         Next j
         For j = 0 To 5
-            CType(Me.Controls.Find("_Moods_" & CStr(j), True)(0), RadioButton).AutoCheck = True
+            CType(Me.Controls.Find("_Moods_" & j, True)(0), RadioButton).AutoCheck = True
         Next j
 
         If N Then
 
             For j = 0 To 1
-                CType(Me.Controls.Find("_Number_" & CStr(j), True)(0), RadioButton).AutoCheck = False
+                CType(Me.Controls.Find("_Number_" & j, True)(0), RadioButton).AutoCheck = False
             Next j
             For j = 0 To 2
-                CType(Me.Controls.Find("_Person_" & CStr(j), True)(0), RadioButton).AutoCheck = False
+                CType(Me.Controls.Find("_Person_" & j, True)(0), RadioButton).AutoCheck = False
             Next j
             For j = 0 To 5
-                CType(Me.Controls.Find("_Tenses_" & CStr(j), True)(0), RadioButton).AutoCheck = False
+                CType(Me.Controls.Find("_Tenses_" & j, True)(0), RadioButton).AutoCheck = False
             Next j
             For j = 0 To 3
-                CType(Me.Controls.Find("_Voices_" & CStr(j), True)(0), RadioButton).AutoCheck = False
+                CType(Me.Controls.Find("_Voices_" & j, True)(0), RadioButton).AutoCheck = False
             Next j
             For j = 0 To 5
-                CType(Me.Controls.Find("_Moods_" & CStr(j), True)(0), RadioButton).AutoCheck = False
+                CType(Me.Controls.Find("_Moods_" & j, True)(0), RadioButton).AutoCheck = False
             Next j
 
         End If
@@ -506,7 +506,7 @@ Partial Friend Class TestAll
         ' TimeLeft2's text is the countdown store itself.
         Dim x As Short = CShort(Val(TimeLeft2.Text))
         If x > 0 Then
-            x -= CShort(1)
+            x -= 1
             TimeLeft2.Text = Trim(Str(x))
         Else
             ' TestOver is not called while another modal window is open.
