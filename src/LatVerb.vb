@@ -245,8 +245,8 @@ Module LatVerb
         Moods(4) = "Participles" : Moods(5) = "Gerundive"
 
         usererr = False
-        crasherror = ChrW(13) & "has caused Latin Verb Master to crash." & _
-         ChrW(13) & ChrW(13) & "Please close this message box and re-run the program."
+        crasherror = ControlChars.Cr & "has caused Latin Verb Master to crash." & _
+         ControlChars.Cr & ControlChars.Cr & "Please close this message box and re-run the program."
         activateform = True
         modalopen = False
         Randomize()
@@ -353,11 +353,11 @@ Module LatVerb
 
             Message = "You must answer the current question before you can end this test."
             If N = 0 Then Message = Message & _
-                    ChrW(13) & ChrW(13) & "Type your answer in the white box and press " & _
+                    ControlChars.Cr & ControlChars.Cr & "Type your answer in the white box and press " & _
                      "'Return' or 'Enter' or click on 'OK'."
 
             If N = 1 Then Message = Message & _
-                    ChrW(13) & ChrW(13) & "Click on one of the five blue panels " & _
+                    ControlChars.Cr & ControlChars.Cr & "Click on one of the five blue panels " & _
                     "(and then click on the yellow panel if you wish to continue with another question)."
             If Not nosound Then
                 My.Computer.Audio.Stop()
@@ -375,8 +375,8 @@ Module LatVerb
                 My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK09, AudioPlayMode.Background)
             End If
 
-            Message = "Click 'Continue' to go on with this test." & ChrW(13)
-            Setups = "Click 'Setup' to return to the Setup panel." & ChrW(13)
+            Message = "Click 'Continue' to go on with this test." & ControlChars.Cr
+            Setups = "Click 'Setup' to return to the Setup panel." & ControlChars.Cr
             Quits = "Click 'Quit' to close down 'Latin Verb Master'."
 
             MessageQc.UserMInfo.Text = Message & Setups & Quits
@@ -460,7 +460,7 @@ Module LatVerb
             TestTrans.Timer2.Enabled = False
         End If
 
-        Message = ChrW(13) & "Press 'OK' to return to the setup panel."
+        Message = ControlChars.Cr & "Press 'OK' to return to the setup panel."
 
         countdownon = False
         If A = 1 Then
@@ -2752,11 +2752,11 @@ Module LatVerb
             X = stream_reader.ReadLine
         Next M
 
-        X = "Overall Top 250 Scores" & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10)
+        X = "Overall Top 250 Scores" & ControlChars.CrLf & ControlChars.CrLf
         For M = 0 To 249
             top250(M) = stream_reader.ReadLine()
             Y = Left(top250(M), 27) & Mid(top250(M), 35, 34)
-            X = X & Y & ChrW(13) & ChrW(10)
+            X = X & Y & ControlChars.CrLf
         Next M
         HighScore.TopTotals.Text = X
         stream_reader.Close()
@@ -3052,7 +3052,7 @@ Module LatVerb
             End If
             For M = 0 To 2 Step 2
                 WellDone.Controls.Find("_Message_" & M, True)(0).Text = "Well done!" & _
-                    ChrW(13) & "You're in the top 10."
+                    ControlChars.Cr & "You're in the top 10."
             Next M
             For M = 1 To 3 Step 2
                 WellDone.Controls.Find("_Message_" & M, True)(0).Text = _
@@ -3069,7 +3069,7 @@ Module LatVerb
 
             For M = 0 To 2 Step 2
                 WellDone.Controls.Find("_Message_" & M, True)(0).Text = "Well done!" & _
-                    ChrW(13) & "You got everything right" & ChrW(13) & _
+                    ControlChars.Cr & "You got everything right" & ControlChars.Cr & _
                     "(though you didn't make it into the top 10)."
             Next M
             For M = 1 To 3 Step 2
@@ -3141,7 +3141,7 @@ Module LatVerb
         Dim nm_text As String = New String(" "c, 25)   ' STRING TO RECEIVE USER NAME
         Dim nm_length As Integer = 25      ' SIZE OF STRING
         GetUserName(nm_text, nm_length)
-        nameofuser = Left(nm_text, InStr(nm_text, Chr(0)) - 1)
+        nameofuser = Left(nm_text, InStr(nm_text, ControlChars.NullChar) - 1)
         If Trim(nameofuser) = "" Then nameofuser = "Anonymous"
         If usernameformat = "ULU" Then
             nameofuser = UCase(Left(nameofuser, 1)) & LCase(Mid(nameofuser, 2, Len(nameofuser) - 2)) & UCase(Right(nameofuser, 1))
@@ -3270,13 +3270,13 @@ Module LatVerb
 
         messages(0) = "The full version of 'Latin Verb Master' is " & _
             "similar to the demo but permits use of verb files of up to 1000 " & _
-            "items each (example included)." & ChrW(13) & _
+            "items each (example included)." & ControlChars.Cr & _
             "Please contact me via my website, www.verbmaster.example, if you would" & _
             " like me to email you the additional files it requires in return for a " & _
             "small (UK £5) contribution to my operating costs via PayPal."
         messages(1) = "For further information on Latin Verb Master," & _
-            ChrW(13) & "please see the 'Windows programs' page at" & _
-            ChrW(13) & "www.verbmaster.example."
+            ControlChars.Cr & "please see the 'Windows programs' page at" & _
+            ControlChars.Cr & "www.verbmaster.example."
         For n As Short = 0 To 8
             Purchase.Controls("_PurchaseInfo_" & n).Text = messages(n)
         Next

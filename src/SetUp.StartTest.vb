@@ -407,7 +407,7 @@ Partial Friend Class SetUp
 		Dim KeyAscii As Integer ' Short
 		KeyAscii = Asc(eventArgs.KeyChar)
 		'----------------------------------------------------------
-		If KeyAscii = 13 Then
+		If KeyAscii = Keys.Return Then
 			' Enter validates the range at once. Focus moves to StartTest only if the range is
 			' accepted.
 			CountTestWords(0)
@@ -529,7 +529,7 @@ Partial Friend Class SetUp
 		Dim KeyAscii As Integer ' Short
 		KeyAscii = Asc(eventArgs.KeyChar)
 		'----------------------------------------------------------
-		If KeyAscii = 13 Then StartTest.Focus()
+		If KeyAscii = Keys.Return Then StartTest.Focus()
 		'---------------------------------------------------------------
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then

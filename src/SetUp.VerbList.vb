@@ -44,11 +44,11 @@ Partial Friend Class SetUp
                 Do
                     testline = vocArrLst.Item(L) : L = L + 1  'go through file until a useful line is found 
                     testline = Trim$(testline)
-                Loop Until (testline <> "" And Strings.Left(testline, 1) <> Chr(46)) Or L >= vocArrLst.Count
+                Loop Until (testline <> "" And Strings.Left(testline, 1) <> ".") Or L >= vocArrLst.Count
                 ' A trailing blank or "." line at the end of the list must not be counted as a
                 ' verb.
-                If L >= vocArrLst.Count And (testline = "" Or Strings.Left(testline, 1) = Chr(46)) Then Exit Do
-                If Strings.Left(testline, 1) = Chr(35) Then
+                If L >= vocArrLst.Count And (testline = "" Or Strings.Left(testline, 1) = ".") Then Exit Do
+                If Strings.Left(testline, 1) = "#" Then
                     'Process contents line
                     testline = Mid$(testline, 2)
                     spacepos = InStr(testline, " ")

@@ -548,17 +548,17 @@ Partial Friend Class TestAll
         Dim KeyCode As Short = CShort(e.KeyCode)  ' returns the keycode; equivalent to wParam
         Dim Shift As Short = CShort(e.KeyData \ &H10000)
 
-        If KeyCode = 13 Then
+        If KeyCode = Keys.Return Then
             ' Enter acts like the OK/Next button. Suppressing KeyPress stops the key from also
             ' reaching the focused control.
             OK_Click(OK, New System.EventArgs)
             e.SuppressKeyPress = True  ' tell Windows not to raise the KeyPress event
         End If
 
-        If KeyCode = 114 Then ' F3 key
+        If KeyCode = Keys.F3 Then
             LatVerb.ToggleMidi()
         End If
-        If KeyCode = 115 Then ' F4 key
+        If KeyCode = Keys.F4 Then
             LatVerb.ToggleWave()
         End If
     End Sub

@@ -174,7 +174,7 @@ Partial Friend Class TestMC
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BUZZNEGATIVE, AudioPlayMode.WaitToComplete)
             End If
             mString = "You have already answered this question." &
-                      Chr(13) & "For a new question, click on the yellow panel above the 5 light blue answer panels."
+                      ControlChars.Cr & "For a new question, click on the yellow panel above the 5 light blue answer panels."
             MessageW.UserMInfo.Text = mString
             ReleaseCapture()
 
@@ -236,7 +236,7 @@ Partial Friend Class TestMC
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BUZZNEGATIVE, AudioPlayMode.WaitToComplete)
             End If
             mString = "You may not select a new question until you have answered the current one." &
-                     Chr(13) & "To answer, click on one of the 5 light blue panels below the yellow question panel."
+                     ControlChars.Cr & "To answer, click on one of the 5 light blue panels below the yellow question panel."
             MessageW.UserMInfo.Text = mString
             ReleaseCapture()
 
@@ -322,10 +322,9 @@ Partial Friend Class TestMC
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
         Select Case KeyCode
-            ' 114 and 115 are F3 and F4.
-            Case 114
+            Case Keys.F3
                 ToggleMidi()
-            Case 115
+            Case Keys.F4
                 ToggleWave()
 
         End Select
