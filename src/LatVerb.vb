@@ -857,7 +857,7 @@ Module LatVerb
     '                               SUBROUTINE StemEnd( C,W,A,R,persU,tensU,voicU,moodU )                                               '
     '########################################################################################################'
     Sub StemEnd(ByVal C As Short, ByVal W As Short, ByVal A As Short, ByVal R As Boolean, ByVal persU As Short, ByVal tensU As Short, ByVal voicU As Short, ByVal moodU As Short)
-        Dim E1, E2, E3, E4, M As Short, SimpleDeponent, repeatitem, hasparts(7), othercheck As Boolean
+        Dim E1, E2, E3, E4, M As Short, SimpleDeponent, repeatitem, noform(7), othercheck As Boolean
 
         ' C = conjugation, W = word index
         ' A = answer number
@@ -1010,17 +1010,17 @@ Module LatVerb
 
                 If pars(3) = 2 Then parse(4) = parse(4) & "r"
 
-                ' hasparts(n) = TRUE IF THE FORM DOES NOT EXIST:
+                ' noform(n) = TRUE IF THE FORM DOES NOT EXIST:
                 othercheck = (voc(2) = "") And ((pars(3) >= 1 And _
                                 pars(1) >= 3) Or ((pars(2) = 3 Or pars(2) = 4) And _
                                 pars(1) = 1)) Or (pars(3) = 1 And nopassive = 1 And pars(2) < 5)
-                hasparts(0) = othercheck
+                noform(0) = othercheck
 
 
-                hasparts(1) = (nopassive = 1 And Not voc(1) = "") And _
+                noform(1) = (nopassive = 1 And Not voc(1) = "") And _
                             ((pars(3) >= 1 Or (pars(3) = 0 And semidep)) And pars(2) < 5)
 
-                hasparts(2) = (nopassive = 2 And Not voc(1) = "") _
+                noform(2) = (nopassive = 2 And Not voc(1) = "") _
                             And ((pars(3) >= 1 Or (pars(3) = 0 And semidep)) And _
                             Not ((pars(1) = 0 And pars(2) >= 2) Or ((pars(1) = 1 Or pars(1) = 3) _
                             And (pars(2) = 3 Or pars(2) = 4))))
@@ -1030,27 +1030,27 @@ Module LatVerb
                                   Or (pars(2) = 4 And ((pars(1) = 3 And pars(3) = 0 And Not semidep) _
                                   Or ((pars(1) = 0 Or pars(1) = 1) And pars(3) = 1)))
 
-                hasparts(3) = SimpleDeponent
+                noform(3) = SimpleDeponent
 
-                hasparts(4) = ((C = 6 Or C = 9 Or C = 11) And (pars(2) = 2 Or pars(2) = 5))
+                noform(4) = ((C = 6 Or C = 9 Or C = 11) And (pars(2) = 2 Or pars(2) = 5))
 
-                hasparts(5) = ((C = 6 Or C = 11) And pars(2) = 4) _
+                noform(5) = ((C = 6 Or C = 11) And pars(2) = 4) _
                     Or ((C = 5 Or C = 10) And pars(2) = 5)
 
-                hasparts(6) = (voc(0) = "fi" And ((pars(2) = 4 Or pars(2) = 5) Or _
+                noform(6) = (voc(0) = "fi" And ((pars(2) = 4 Or pars(2) = 5) Or _
                                         (pars(2) = 3 And pars(1) > 0)))
 
-                hasparts(7) = (semidep Or reflexive) And pars(3) >= 1
+                noform(7) = (semidep Or reflexive) And pars(3) >= 1
 
                 If R Then
-                    If hasparts(0) Then repeatitem = False
-                    If hasparts(1) Then repeatitem = False
-                    If hasparts(2) Then repeatitem = False
-                    If hasparts(3) Then repeatitem = False
-                    If hasparts(4) Then repeatitem = False
-                    If hasparts(5) Then repeatitem = False
-                    If hasparts(6) Then repeatitem = False
-                    If hasparts(7) Then repeatitem = False
+                    If noform(0) Then repeatitem = False
+                    If noform(1) Then repeatitem = False
+                    If noform(2) Then repeatitem = False
+                    If noform(3) Then repeatitem = False
+                    If noform(4) Then repeatitem = False
+                    If noform(5) Then repeatitem = False
+                    If noform(6) Then repeatitem = False
+                    If noform(7) Then repeatitem = False
                 End If
 
             Loop Until (repeatitem = True Or M > 25)
@@ -1069,17 +1069,15 @@ Module LatVerb
 
         Loop Until Not qcode = qprcode
 
-        Dim passabs As Boolean, EO As Boolean, DO1 As Boolean
+        Dim passabs As Boolean
         passabs = False
         For M = 0 To 7
-            passabs = passabs Or hasparts(M)
+            passabs = passabs Or noform(M)
         Next
 
-        EO = (passabs = False)
-        DO1 = (passabs = False)
         latq = "" : engq = ""
-        If EO = True Then EnglishVerb(C, R)
-        If DO1 = True Then LatinVerb(C, R)
+        If Not passabs Then EnglishVerb(C, R)
+        If Not passabs Then LatinVerb(C, R)
         If R Then
             If langopt = 0 Then
 
@@ -2860,7 +2858,7 @@ Module LatVerb
     Sub UpdateHighScores(ByVal N As Short)
         Dim M, M0, N0, N2, N3 As Short, pcode As String
         Dim msg, totalstr, choicestr, resultstr, numberstr, timestr As String
-        Dim SCN, flag2, flag3 As Boolean
+        Dim scoreadded, placed, warned As Boolean
         Dim stream_writer As StreamWriter
         Dim f As Form = Test
         If N = 1 Then f = TestMC
@@ -2872,8 +2870,8 @@ Module LatVerb
         prevtotalscore = "Last Score  : " & Trim(Str(totalscore))
 
         msg = "Your score would make the high score table but will not be added because you must answer at least 5 questions and get at least two thirds (67%) of your answers right."
-        SCN = False
-        flag3 = False
+        scoreadded = False
+        warned = False
         resultstr = Trim(Str(score)) & "/" & Trim(Str(asked))
         choicestr = "m" : numberstr = "" : pcode = ""
         If testopt >= 1 Then
@@ -2904,7 +2902,7 @@ Module LatVerb
             End If
         End If
         pcode = choicestr & timestr & " " & totalstr & Space(5 - Len(numberstr)) & numberstr
-        flag2 = False
+        placed = False
 
         ' TURN OFF EXISTING FLAGS
         For M = 0 To 9
@@ -2920,7 +2918,7 @@ Module LatVerb
         For M = 0 To 9
             If totalscore > Val(top10(M, 2)) Then
                 If score < asked * 2 / 3 Or asked < 5 Then
-                    flag3 = True
+                    warned = True
                     If Not nosound Then
                         My.Computer.Audio.Stop()
                         My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, _
@@ -2930,13 +2928,13 @@ Module LatVerb
                     Exit For
                 Else
                     ' note position (N2) where CURRENT SCORE should be placed.
-                    N2 = M : flag2 = True : SCN = True : Exit For
+                    N2 = M : placed = True : scoreadded = True : Exit For
                 End If
             End If
         Next M
 
         ' INSERT highscore AND SHIFT LOWER SCORE INFO DOWN 1 POSITION
-        If flag2 Then
+        If placed Then
             N3 = N2 - CShort((N2 = 0))
             For M = 9 To N3 Step -1
                 For M0 = 0 To 4
@@ -2981,12 +2979,12 @@ Module LatVerb
             stream_writer.Close()
         End If
 
-        flag2 = False
+        placed = False
         For M = 0 To 249
             If totalscore > Val(Mid(top250(M), 47, 11)) Then
                 ' Postpone confirmation message to after overall top 10 message
                 If score < asked * 2 / 3 Or asked < 5 Then
-                    If Not flag3 Then
+                    If Not warned Then
                         If Not nosound Then
                             My.Computer.Audio.Stop()
                             My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, _
@@ -2995,13 +2993,13 @@ Module LatVerb
                         MessageHs.UserMInfo.Text = msg : MessageHs.ShowDialog()
                     End If
                 Else
-                    N2 = M : flag2 = True : SCN = True : Exit For
+                    N2 = M : placed = True : scoreadded = True : Exit For
                 End If
                 Exit For
             End If
         Next M
 
-        If flag2 Then
+        If placed Then
             N3 = N2 - CShort((N2 = 0))
             For M = 249 To N3 Step -1
                 numberstr = Trim(Str(Val(Left(top250(M), 3))))
@@ -3043,7 +3041,7 @@ Module LatVerb
             stream_writer.Close()
         End If
 
-        If SCN Then
+        If scoreadded Then
 
             If Not nosound Then
                 My.Computer.Audio.Stop()
@@ -3083,55 +3081,55 @@ Module LatVerb
     '                               FUNCTION tenseschosen AS STRING                                               '
     '########################################################################################################'
     Function tenseschosen() As String
-        Dim M As Short, str20 As String = ""
+        Dim M As Short, codes As String = ""
         If Not testopt = 3 Then
             For M = 0 To 5
                 If (tensopt And CLng(2 ^ M)) Then _
-                            str20 = str20 & Mid("pfirul", M + 1, 1)
+                            codes = codes & Mid("pfirul", M + 1, 1)
             Next M
         End If
-        Return str20 & Space(6 - Len(str20))
+        Return codes & Space(6 - Len(codes))
     End Function
     '########################################################################################################'
     '                               FUNCTION conjschosen AS STRING                                               '
     '########################################################################################################'
     Function conjschosen() As String
-        Dim M As Short, str20 As String = ""
+        Dim M As Short, codes As String = ""
         For M = 0 To 11
             If (conjopt And CLng(2 ^ M)) Then _
-                   str20 = str20 & Mid("12345spefvnm", M + 1, 1)
+                   codes = codes & Mid("12345spefvnm", M + 1, 1)
         Next M
-        str20 = str20 & Space(12 - Len(str20))
+        codes = codes & Space(12 - Len(codes))
         If paraopt = 1 Then
-            str20 = str20 & "P"
+            codes = codes & "P"
         End If
-        Return str20 & Space(13 - Len(str20))
+        Return codes & Space(13 - Len(codes))
     End Function
     '########################################################################################################'
     '                               FUNCTION moodschosen AS STRING                                               '
     '########################################################################################################'
     Function moodschosen() As String
-        Dim M As Short, str20 As String = ""
+        Dim M As Short, codes As String = ""
         If Not testopt = 3 Then
             For M = 0 To 5
                 If (moodopt And CLng(2 ^ M)) Then _
-                       str20 = str20 & Mid("isvfp", M + 1, 1)
+                       codes = codes & Mid("isvfp", M + 1, 1)
             Next M
         End If
-        Return str20 & Space(5 - Len(str20))
+        Return codes & Space(5 - Len(codes))
     End Function
     '########################################################################################################'
     '                               FUNCTION voiceschosen AS STRING                                               '
     '########################################################################################################'
     Function voiceschosen() As String
-        Dim M As Short, str20 As String = ""
+        Dim M As Short, codes As String = ""
         If Not testopt = 3 Then
             For M = 0 To 2
                 If (voicopt And CLng(2 ^ M)) Then _
-                        str20 = str20 & Mid("apd", M + 1, 1)
+                        codes = codes & Mid("apd", M + 1, 1)
             Next M
         End If
-        Return str20 & Space(3 - Len(str20))
+        Return codes & Space(3 - Len(codes))
     End Function
     '########################################################################################################' 
     '                               SUBROUTINE Get_User_Name                                          '

@@ -13,15 +13,15 @@ Partial Friend Class SetUp
         ' handler here parses its control name this way, so renaming a control changes its value.
         Dim presetindex As Short = CShort(Mid(ctrlname, InStrRev(ctrlname, "_") + 1))
         Dim S As Short
-        Dim TempSound As Boolean
+        Dim wasmuted As Boolean
 
-        ' TempSound ends up holding the mute flag as it was on entry: True if already muted, False
+        ' wasmuted ends up holding the mute flag as it was on entry: True if already muted, False
         ' if the click just played.
-        TempSound = True
+        wasmuted = True
         If Not LatVerb.nosound Then
             My.Computer.Audio.Stop()
             My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK09, AudioPlayMode.Background) 'click
-            TempSound = False
+            wasmuted = False
         End If
 
         For S = 0 To 8
@@ -137,7 +137,7 @@ Partial Friend Class SetUp
             Controls.Find("_VoicSel_" & S, True)(0).Enabled = ((presetindex = 0) Or (presetindex = 8)) And Not (LatVerb.testopt = 3)
         Next S
         ' Restores the mute state found on entry.
-        LatVerb.nosound = TempSound
+        LatVerb.nosound = wasmuted
     End Sub
 
     ''' <summary>
@@ -181,14 +181,14 @@ Partial Friend Class SetUp
     Private Sub VoicSel_CheckStateChanged(sender As Object, e As EventArgs) Handles _VoicSel_2.CheckStateChanged, _VoicSel_1.CheckStateChanged, _VoicSel_0.CheckStateChanged
         If Not IsInitialized Then Exit Sub
         Dim ctrlname As String = CType(sender, Control).Name
-        Dim vocindex As Short = CShort(Mid(ctrlname, InStrRev(ctrlname, "_") + 1))
+        Dim voicindex As Short = CShort(Mid(ctrlname, InStrRev(ctrlname, "_") + 1))
 
         If Not LatVerb.nosound Then
             My.Computer.Audio.Stop()
             My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK05, AudioPlayMode.Background)
         End If
 
-        If CType(Controls.Find("_VoicSel_" & vocindex, True)(0), CheckBox).CheckState = CheckState.Unchecked Then LatVerb.voicopt -= CShort(2 ^ vocindex) Else LatVerb.voicopt += CShort(2 ^ vocindex)
+        If CType(Controls.Find("_VoicSel_" & voicindex, True)(0), CheckBox).CheckState = CheckState.Unchecked Then LatVerb.voicopt -= CShort(2 ^ voicindex) Else LatVerb.voicopt += CShort(2 ^ voicindex)
         ' The box is enabled only if voice bit 1 (2) or bit 2 (4) is set. voicopt = 1 gives 1 And
         ' 6 = 0, so it is disabled.
         MascSel.Enabled = LatVerb.voicopt And 6
@@ -223,7 +223,7 @@ Partial Friend Class SetUp
         If CBool(sender.Checked) Then
             Dim ctrlname As String = CType(sender, Control).Name
             Dim testopt As Short = CShort(Mid(ctrlname, InStrRev(ctrlname, "_") + 1))
-            Dim TempSound As Boolean = LatVerb.nosound
+            Dim wasmuted As Boolean = LatVerb.nosound
             Dim S As Short
 
             If Not LatVerb.nosound Then
@@ -232,7 +232,7 @@ Partial Friend Class SetUp
             End If
             LatVerb.testopt = testopt
             ' Mutes the clicks from the handlers this change sets off, only if sound was on.
-            If Not TempSound Then LatVerb.nosound = True
+            If Not wasmuted Then LatVerb.nosound = True
 
             If LatVerb.testopt >= 2 Then
                 LatVerb.langopt = 0    ' these tests are Latin only
@@ -295,7 +295,7 @@ Partial Friend Class SetUp
             If LatVerb.userstatus = 0 Then DemoOptionsSet()
 
             ' Unmutes only if this handler did the muting. A user who had sound off stays muted.
-            If Not TempSound Then LatVerb.nosound = False
+            If Not wasmuted Then LatVerb.nosound = False
         End If
     End Sub
 

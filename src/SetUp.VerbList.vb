@@ -61,7 +61,7 @@ Partial Friend Class SetUp
                     If J < 1 Or J > 100 Then
                         FileError(word(LatVerb.P, 0), L, 7) : Exit Do
                     End If
-                    ' Pads the number to a fixed width so the handler at 284 can read it back from
+                    ' Pads the number to a fixed width so the contents list handler can read it back from
                     ' the first five characters. For example, 7 gets four spaces ("    7
                     ' Title"), 12 gets two ("  12   Title"), and 100 gets none.
                     contents(J) = Space(2 * (3 - Len(Trim(Str(J))))) + Trim(Str(J)) + "   " + Trim(Mid$(testline, spacepos + 1))
@@ -292,7 +292,7 @@ Partial Friend Class SetUp
     End Sub
 
     Private Function ItemsSelected(ByVal N As Short) As String
-        Dim J, KT As Short
+        Dim J, conj As Short
         Dim colors(2) As String
         Dim holder As String
         holder = "" : LatVerb.WordSelInit()
@@ -304,16 +304,16 @@ Partial Friend Class SetUp
         For J = 1 To wordsel(0)
             ' The conjugation is derived from fields 0 and 1 and determines which principal parts
             ' are shown.
-            KT = FindConjugation(word(wordsel(J), 0), word(wordsel(J), 1))
+            conj = FindConjugation(word(wordsel(J), 0), word(wordsel(J), 1))
             holder = holder + "\fs20 " + colors(0) + word(wordsel(J), 6)
-            holder = holder + "\tab" + colors(1) & GetPrincipalParts(wordsel(J), KT, colors(2)) & "\line "
+            holder = holder + "\tab" + colors(1) & GetPrincipalParts(wordsel(J), conj, colors(2)) & "\line "
         Next J
         Return holder
     End Function
 
 #End Region
 
-#Region "View Selection"
+#Region "Contents List"
     Private Sub ContentList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContentList.SelectedIndexChanged
         If Not LatVerb.nosound Then
             My.Computer.Audio.Stop()

@@ -123,7 +123,7 @@ Partial Friend Class TestMC
 
     Private Sub SetQuestion()
 
-        Dim k As Short, useless As String
+        Dim k As Short, temp As String
 
         answered = False
 
@@ -140,9 +140,9 @@ Partial Friend Class TestMC
         ' answer(0).
         rightans = Int(5 * Rnd()) ' point at which correct answer is to be placed
 
-        useless = answer(0)
+        temp = answer(0)
         answer(0) = answer(rightans)
-        answer(rightans) = useless
+        answer(rightans) = temp
 
         ' Only slots 0 to 3 show real answers. Slot 4 always reads "None of these", so when
         ' rightans is 4 the correct answer stays hidden until the question is answered.
