@@ -71,7 +71,7 @@ Module LatVerb
     '                                 FUNCTION FileExist( RETURNS BOOLEAN )                                  '
     '########################################################################################################'
     Public Function FileExist(ByVal sFileName As String) As Boolean
-        Return IIf(Dir(sFileName) <> "", True, False)
+        Return Dir(sFileName) <> ""
     End Function
 
     '########################################################################################################'

@@ -226,7 +226,6 @@ Friend Class Test
 	End Sub
 	Private Sub Test_KeyDown(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If KeyCode = System.Windows.Forms.Keys.Return Then
             OK_Click(OK, New System.EventArgs())
             eventArgs.SuppressKeyPress = True

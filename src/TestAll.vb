@@ -546,7 +546,6 @@ Partial Friend Class TestAll
         ' not used by the control. In practice it only raises the event for KeyCodes F1 to F12, KeyCode Enter.
 
         Dim KeyCode As Short = CShort(e.KeyCode)  ' returns the keycode; equivalent to wParam
-        Dim Shift As Short = CShort(e.KeyData \ &H10000)
 
         If KeyCode = Keys.Return Then
             ' Enter acts like the OK/Next button. Suppressing KeyPress stops the key from also

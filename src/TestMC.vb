@@ -319,7 +319,6 @@ Partial Friend Class TestMC
     Private Sub TestMC_KeyDown(ByVal eventSender As Object, ByVal eventArgs As KeyEventArgs) _
         Handles MyBase.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
 
         Select Case KeyCode
             Case Keys.F3

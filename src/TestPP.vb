@@ -249,10 +249,8 @@ Friend Class TestPP
     End Sub
 
     Private Sub TestPP_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        Dim keycode, shiftcode As Short
+        Dim keycode As Short
         keycode = e.KeyCode
-        ' Modifier bits: Shift gives 1, Ctrl 2, Alt 4.
-        shiftcode = e.KeyData \ &H10000
         If keycode = Keys.Enter Then
             OK_Click(OK, New EventArgs())
             ' KeyPreview sends Enter here first. Suppressing it keeps the text boxes from handling

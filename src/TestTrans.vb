@@ -279,7 +279,7 @@ Public Class TestTrans
 	End Sub
 
     Private Sub Test_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-        Dim k As Short = e.KeyCode, m As Short = e.KeyData \ &H10000
+        Dim k As Short = e.KeyCode
         If k = Keys.Enter Then OK_Click(OK, New System.EventArgs) : e.SuppressKeyPress = True
         If k = Keys.F3 Then ToggleMidi()
         If k = Keys.F4 Then ToggleWave()
