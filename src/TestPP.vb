@@ -77,23 +77,23 @@ Friend Class TestPP
     End Sub
 
     Private Sub SetQuestion()
-        Dim Identifier As Short
+        Dim part As Short
         nosound = True
         SetQuest(3)
-        For Identifier = 0 To 4
-            Me.Controls.Find("_QuestionPP_" & Identifier, True)(0).Text = quest(Identifier)
-            Me.Controls.Find("_QuestionPP_" & Identifier, True)(0).Font = New Font("Arial", 14)
+        For part = 0 To 4
+            Me.Controls.Find("_QuestionPP_" & part, True)(0).Text = quest(part)
+            Me.Controls.Find("_QuestionPP_" & part, True)(0).Font = New Font("Arial", 14)
             ' Narrow font for answers over 10 characters so they fit the 133-pixel boxes.
-            If Len(answer(Identifier)) > 10 Then
-                Me.Controls.Find("_QuestionPP_" & Identifier, True)(0).Font = New Font("Arial Narrow", 14)
+            If Len(answer(part)) > 10 Then
+                Me.Controls.Find("_QuestionPP_" & part, True)(0).Font = New Font("Arial Narrow", 14)
             End If
-            DirectCast(Me.Controls.Find("_QuestionPP_" & Identifier, True)(0), TextBox).ReadOnly = False
+            DirectCast(Me.Controls.Find("_QuestionPP_" & part, True)(0), TextBox).ReadOnly = False
             ' Parts already given stay read-only. Only blank boxes take input.
-            If Me.Controls.Find("_QuestionPP_" & Identifier, True)(0).Text <> "" Then
-                DirectCast(Me.Controls.Find("_QuestionPP_" & Identifier, True)(0), TextBox).ReadOnly = True
+            If Me.Controls.Find("_QuestionPP_" & part, True)(0).Text <> "" Then
+                DirectCast(Me.Controls.Find("_QuestionPP_" & part, True)(0), TextBox).ReadOnly = True
             End If
 
-            Me.Controls.Find("_AnsPP_" & Identifier, True)(0).Text = ""
+            Me.Controls.Find("_AnsPP_" & part, True)(0).Text = ""
         Next
         OK.Text = "OK"
         Answer1.Text = ""
@@ -114,7 +114,7 @@ Friend Class TestPP
         ' OK.Text is the state: "OK" grades the typed parts, "Next" loads the next question.
         If OK.Text = "OK" Then
             asked += 1
-            Dim Identifier As Short
+            Dim part As Short
             Dim goodanswer As Boolean
             goodanswer = True
             Dim smallalternative As Boolean
@@ -122,14 +122,14 @@ Friend Class TestPP
             Dim thisanswer As String
             Dim thisquestion As String
             Dim thisending As String
-            Identifier = 0
+            part = 0
             Do
-                thisquestion = LCase(Trim(Me.Controls.Find("_QuestionPP_" & Identifier, True)(0).Text))
-                thisanswer = LCase(answer(Identifier))
+                thisquestion = LCase(Trim(Me.Controls.Find("_QuestionPP_" & part, True)(0).Text))
+                thisanswer = LCase(answer(part))
 
                 ' The empty check keeps Strings.Left from getting a negative length. An empty
                 ' fourth part is compared plainly.
-                If Identifier = 3 And thisanswer <> "" Then
+                If part = 3 And thisanswer <> "" Then
                     thisending = Microsoft.VisualBasic.Right(thisquestion, 2)
                     Select Case thisending
                         Case Is = "us"
@@ -149,8 +149,8 @@ Friend Class TestPP
                 Else
                     If thisquestion <> thisanswer Then goodanswer = False
                 End If
-                Identifier += 1
-            Loop Until Identifier > 4
+                part += 1
+            Loop Until part > 4
             If goodanswer Then
                 If nosound = False Then
                     My.Computer.Audio.Stop()
@@ -166,26 +166,26 @@ Friend Class TestPP
                 End If
                 Answer1.ForeColor = Color.Red
                 Answer1.Text = "Wrong - answer below (red shows corrections, blank shows part missing)"
-                Identifier = 0
+                part = 0
                 Do
-                    If LCase(Trim(Me.Controls.Find("_QuestionPP_" & Identifier, True)(0).Text)) = LCase(answer(Identifier)) Or (Identifier = 3 And smallalternative) Then
-                        Me.Controls.Find("_AnsPP_" & Identifier, True)(0).ForeColor = Color.Green
+                    If LCase(Trim(Me.Controls.Find("_QuestionPP_" & part, True)(0).Text)) = LCase(answer(part)) Or (part = 3 And smallalternative) Then
+                        Me.Controls.Find("_AnsPP_" & part, True)(0).ForeColor = Color.Green
                     Else
-                        Me.Controls.Find("_AnsPP_" & Identifier, True)(0).ForeColor = Color.Red
+                        Me.Controls.Find("_AnsPP_" & part, True)(0).ForeColor = Color.Red
                     End If
                     ' Shows the "-us" form the student typed, so a correct alternative is not
                     ' displayed as a correction. This overwrites answer(3) for this question.
-                    If Identifier = 3 And smallalternative Then answer(Identifier) = Strings.Left(answer(Identifier), Len(answer(Identifier)) - 2) & "us"
-                    Me.Controls.Find("_AnsPP_" & Identifier, True)(0).Text = answer(Identifier)
-                    Me.Controls.Find("_AnsPP_" & Identifier, True)(0).Font = New Font("Arial", 14)
-                    If Len(answer(Identifier)) > 10 Then
-                        Me.Controls.Find("_AnsPP_" & Identifier, True)(0).Font = New Font("Arial Narrow", 14)
+                    If part = 3 And smallalternative Then answer(part) = Strings.Left(answer(part), Len(answer(part)) - 2) & "us"
+                    Me.Controls.Find("_AnsPP_" & part, True)(0).Text = answer(part)
+                    Me.Controls.Find("_AnsPP_" & part, True)(0).Font = New Font("Arial", 14)
+                    If Len(answer(part)) > 10 Then
+                        Me.Controls.Find("_AnsPP_" & part, True)(0).Font = New Font("Arial Narrow", 14)
                     End If
-                    If Len(answer(Identifier)) > 15 Then
-                        Me.Controls.Find("_AnsPP_" & Identifier, True)(0).Font = New Font("Arial Narrow", 12)
+                    If Len(answer(part)) > 15 Then
+                        Me.Controls.Find("_AnsPP_" & part, True)(0).Font = New Font("Arial Narrow", 12)
                     End If
-                    Identifier += 1
-                Loop Until Identifier > 4
+                    part += 1
+                Loop Until part > 4
             End If
             ShowScore(0, score, asked, Me)
             OK.Text = "Next"
