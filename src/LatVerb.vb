@@ -1076,8 +1076,7 @@ Module LatVerb
         Next
 
         latq = "" : engq = ""
-        If Not passabs Then EnglishVerb(C, R)
-        If Not passabs Then LatinVerb(C, R)
+        If Not passabs Then EnglishVerb(C, R) : LatinVerb(C, R)
         If R Then
             If langopt = 0 Then
 
